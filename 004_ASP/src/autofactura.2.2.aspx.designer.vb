@@ -1,0 +1,7 @@
+Option Strict On
+Option Explicit On
+
+
+Partial Public Class autofactura
+
+End Class

@@ -1,0 +1,9 @@
+Imports system
+Imports System.Data.SqlClient
+Imports Operaciones
+
+
+Partial Class autofactura
+
+
+End Class
