@@ -12,6 +12,7 @@ Imports System.Net.Security
 
 Public Class login
     Inherits System.Web.UI.Page
+    Implements System.Web.SessionState.IRequiresSessionState
 
 
     Public Property EstacionActual() As Estacion

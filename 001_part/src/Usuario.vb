@@ -1,0 +1,6 @@
+<Serializable()>
+Public Class Usuario
+
+    Property NumUsuario() As Integer
+
+End Class
