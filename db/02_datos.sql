@@ -6,7 +6,7 @@ INSERT INTO TEstacion (NumEs, RazonSocial, Siglas, Direccion, Ciudad, Estado, Te
 VALUES (1, 'SERVICIO LAS PALMAS SA DE CV', 'PALMAS', 'AV. JUAREZ 100', 'GUADALAJARA', 'JALISCO', '33 3600 0000', '33 3600 0001', 'SPA010101AB1')
 GO
 INSERT INTO TConfiguracionFE (NumEs, NumSerieElectronicaInternet, DirectorioPDF, DirectorioXML, PermitirFacturacionInternet, PermitirFacturacionLocalSinLoguearse)
-VALUES (1, 2, 'fe\pdf', 'fe\xml', 1, 1)
+VALUES (1, 2, 'fe/pdf', 'fe/xml', 1, 1)
 GO
 INSERT INTO TSeries (NumSerie, Descripcion, NumFacturaSerie) VALUES (1, 'A', 1), (2, 'I', 1)
 GO

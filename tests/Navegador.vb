@@ -2,7 +2,6 @@ Imports System.IO
 Imports System.Net
 Imports System.Text
 Imports System.Text.RegularExpressions
-Imports System.Web
 
 ''' <summary>
 ''' Un navegador mínimo para las pruebas: abre páginas del sitio, guarda las cookies, sigue las
@@ -29,7 +28,7 @@ Public Class Navegador
     ''' </summary>
     Public Function Enviar(ByVal Campos As IDictionary(Of String, String), Optional ByVal Boton As String = "", Optional ByVal Evento As String = "", Optional ByVal Argumento As String = "") As String
         Dim Forma As Match = Regex.Match(Html, "<form[^>]*>", RegexOptions.IgnoreCase)
-        Dim Accion As String = HttpUtility.HtmlDecode(Atributo(Forma.Value, "action"))
+        Dim Accion As String = WebUtility.HtmlDecode(Atributo(Forma.Value, "action"))
         Dim Valores As New List(Of KeyValuePair(Of String, String))
         Dim Nombres As New List(Of String)
 
@@ -60,7 +59,7 @@ Public Class Navegador
         For Each Texto As Match In Regex.Matches(Html, "<textarea([^>]*)>(.*?)</textarea>", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             Dim Nombre As String = Atributo(Texto.Groups(1).Value, "name")
             Nombres.Add(Nombre)
-            Valores.Add(Par(Nombre, HttpUtility.HtmlDecode(Texto.Groups(2).Value)))
+            Valores.Add(Par(Nombre, WebUtility.HtmlDecode(Texto.Groups(2).Value)))
         Next
 
         For Each Campo In Campos
@@ -84,7 +83,7 @@ Public Class Navegador
             Valores.Add(Par("__EVENTARGUMENT", Argumento))
         End If
 
-        Dim Cuerpo As String = String.Join("&", Valores.Select(Function(v) HttpUtility.UrlEncode(v.Key) & "=" & HttpUtility.UrlEncode(v.Value)))
+        Dim Cuerpo As String = String.Join("&", Valores.Select(Function(v) WebUtility.UrlEncode(v.Key) & "=" & WebUtility.UrlEncode(v.Value)))
         Return Pedir(New Uri(Url, Accion), Cuerpo)
     End Function
 
@@ -99,7 +98,8 @@ Public Class Navegador
     Private Function Pedir(ByVal Direccion As Uri, ByVal Cuerpo As String) As String
         Dim Peticion As HttpWebRequest = CType(WebRequest.Create(Direccion), HttpWebRequest)
         Peticion.CookieContainer = Cookies
-        Peticion.AllowAutoRedirect = True
+        ' Las redirecciones se siguen aquí: Location puede traer UTF-8 (cambiar_contraseña.aspx).
+        Peticion.AllowAutoRedirect = False
         Peticion.Timeout = 120000
         If Cuerpo IsNot Nothing Then
             Peticion.Method = "POST"
@@ -115,6 +115,11 @@ Public Class Navegador
         Catch ex As WebException When ex.Response IsNot Nothing
             Respuesta = CType(ex.Response, HttpWebResponse)
         End Try
+        If CInt(Respuesta.StatusCode) >= 300 AndAlso CInt(Respuesta.StatusCode) < 400 Then
+            Dim Destino As String = Encoding.UTF8.GetString(Encoding.GetEncoding("ISO-8859-1").GetBytes(Respuesta.Headers("Location")))
+            Respuesta.Close()
+            Return Pedir(New Uri(Direccion, Destino), Nothing)
+        End If
         Using Respuesta
             Using Memoria As New MemoryStream()
                 Respuesta.GetResponseStream().CopyTo(Memoria)
@@ -123,7 +128,8 @@ Public Class Navegador
             Url = Respuesta.ResponseUri
             ContentDisposition = If(Respuesta.Headers("Content-Disposition"), "")
         End Using
-        Html = Encoding.UTF8.GetString(Bytes)
+        ' Una descarga deja la página donde estaba, como en el navegador.
+        If Not ContentDisposition.Contains("attachment") Then Html = Encoding.UTF8.GetString(Bytes)
         Return Html
     End Function
 
@@ -134,7 +140,7 @@ Public Class Navegador
     Private Shared Function Atributo(ByVal Etiqueta As String, ByVal Nombre As String) As String
         Dim Valor As Match = Regex.Match(Etiqueta, "\s" & Nombre & "\s*=\s*(""([^""]*)""|'([^']*)')", RegexOptions.IgnoreCase)
         If Not Valor.Success Then Return ""
-        Return HttpUtility.HtmlDecode(Valor.Groups(2).Value & Valor.Groups(3).Value)
+        Return WebUtility.HtmlDecode(Valor.Groups(2).Value & Valor.Groups(3).Value)
     End Function
 
 End Class

@@ -27,8 +27,9 @@ Public Class factEstacion
             .RFC = Fila("RFC").ToString().Trim()
             .ConfiguracionFE = New ConfiguracionFE
             .ConfiguracionFE.NumSerieElectronicaInternet = ToEntero(Fila("NumSerieElectronicaInternet"))
-            .ConfiguracionFE.DirectorioPDF = Fila("DirectorioPDF").ToString()
-            .ConfiguracionFE.DirectorioXML = Fila("DirectorioXML").ToString()
+            ' A relative directory is taken from the working directory of the site.
+            .ConfiguracionFE.DirectorioPDF = IO.Path.GetFullPath(Fila("DirectorioPDF").ToString())
+            .ConfiguracionFE.DirectorioXML = IO.Path.GetFullPath(Fila("DirectorioXML").ToString())
             .ConfiguracionFE.PermitirFacturacionInternet = CBool(Fila("PermitirFacturacionInternet"))
             .ConfiguracionFE.PermitirFacturacionLocalSinLoguearse = CBool(Fila("PermitirFacturacionLocalSinLoguearse"))
         End With

@@ -7,7 +7,9 @@ Public Class factImpuestos
 
     ''' <summary>Los impuestos; -1 no filtra.</summary>
     Function GetImpuestos(ByVal NumImpuesto As Integer, ByVal TipoImpuesto As Integer, ByVal TipoAplicacionImpuesto As Integer) As Boolean
-        DataAdapter("SELECT NumImpuesto, Descripcion, Tasa, TipoImpuesto, TipoAplicacionImpuesto, @BD as BD " &
+        DataAdapter("SELECT NumImpuesto, Descripcion, Tasa, CAST(Tasa AS FLOAT) as Valor, TipoImpuesto, TipoAplicacionImpuesto, @BD as BD, " &
+                    "CASE TipoImpuesto WHEN 1 THEN 'IVA' WHEN 2 THEN 'ISR' WHEN 3 THEN 'IEPS' ELSE '' END as TipoImpuestoD, " &
+                    "CASE TipoAplicacionImpuesto WHEN 1 THEN 'TRASLADO' ELSE 'RETENCION' END as TipoAplicacionImpuestoD " &
                     "FROM TImpuestos " &
                     "WHERE (NumImpuesto = @NumImpuesto or @NumImpuesto = -1) " &
                     "AND (TipoImpuesto = @TipoImpuesto or @TipoImpuesto = -1) " &

@@ -54,7 +54,7 @@ Public Class WS_Facturacion
 
                             If mFacturas.RealizarFactura(NumSerieINTERNET, NumMov, mEmpresas.NumEmpresa, 0, mFacturas.Movimiento.Monto, mTipoPago, "", mDescripcion, 1) Then
                                 Dim Numfactura As Integer = mFacturas.NumTransaccion
-                                If mFacturas.EsperarRespuesta(Numfactura, Now) Then
+                                If Left(mFacturas.EsperarRespuesta(Numfactura, Now), 2) = "00" Then
                                     Dim mFactura As factFacturas.factFactura = mFacturas.BuscarFacturaE(Numfactura)
                                     Dim mNomArchivo As String = mFacturas.NombreArchivo
 
@@ -107,6 +107,7 @@ Public Class WS_Facturacion
 
     Protected Function GetBytes(ByVal Path As String) As Byte()
         Dim mBytes() As Byte = Nothing
+        Path = Path.Replace("\"c, System.IO.Path.DirectorySeparatorChar)
         If System.IO.File.Exists(Path) Then
             Dim mStreamReader As New System.IO.StreamReader(Path, System.Text.Encoding.Default)
             mBytes = mStreamReader.CurrentEncoding.GetBytes(mStreamReader.ReadToEnd)
@@ -117,6 +118,7 @@ Public Class WS_Facturacion
 
     Protected Function GetBytesString(ByVal Path As String) As String
         Dim mBytes() As Byte = Nothing
+        Path = Path.Replace("\"c, System.IO.Path.DirectorySeparatorChar)
         If System.IO.File.Exists(Path) Then
             Dim mStreamReader As New System.IO.StreamReader(Path, System.Text.Encoding.Default)
             mBytes = mStreamReader.CurrentEncoding.GetBytes(mStreamReader.ReadToEnd)

@@ -168,7 +168,7 @@ Partial Class listar_facturas
                             OnError(Me, "No se encontro la factura", New Exception, "")
                         End If
                 End Select
-            Catch ex As Exception
+            Catch ex As Exception When Not TypeOf ex Is System.Threading.ThreadAbortException
                 OnError(Me, "No se encontro la factura", ex, "")
             End Try
 
@@ -181,8 +181,8 @@ Partial Class listar_facturas
     ''' with "C:\FE\PDF\", so the result is Nothing.
     ''' </summary>
     Private Shared Function RutaDentroDeDirectorio(ByVal directorio As String, ByVal archivo As String) As String
-        Dim baseCompleta As String = Path.GetFullPath(directorio & "\")
-        Dim rutaCompleta As String = Path.GetFullPath(String.Format("{0}\{1}", directorio, archivo))
+        Dim baseCompleta As String = Path.GetFullPath((directorio & "\").Replace("\"c, Path.DirectorySeparatorChar))
+        Dim rutaCompleta As String = Path.GetFullPath(String.Format("{0}\{1}", directorio, archivo).Replace("\"c, Path.DirectorySeparatorChar))
         If rutaCompleta.StartsWith(baseCompleta, StringComparison.OrdinalIgnoreCase) Then
             Return rutaCompleta
         End If
@@ -221,9 +221,9 @@ Partial Class listar_facturas
             ' any other value shows the red one.
             If Not IsDBNull(GvFacturas.DataKeys(e.Row.RowIndex)("EnviadoPorCorreo")) Then
                 If ToEntero(GvFacturas.DataKeys(e.Row.RowIndex)("EnviadoPorCorreo").ToString) = 2 Then
-                    FCLabel(e.Row, "lblCorreoEnviado").Text = "<img src='/privivan/design/SobreVerde.gif' />"
+                    FCLabel(e.Row, "lblCorreoEnviado").Text = "<img src='/facturas/design/SobreVerde.gif' />"
                 Else
-                    FCLabel(e.Row, "lblCorreoEnviado").Text = "<img src='/privivan/design/SobreRojo.gif' />"
+                    FCLabel(e.Row, "lblCorreoEnviado").Text = "<img src='/facturas/design/SobreRojo.gif' />"
                 End If
             End If
             If GvFacturas.DataKeys(e.Row.RowIndex)("NombreArchivo").ToString.Trim <> "" Then

@@ -150,7 +150,7 @@ Partial Class mantenimiento_facturas_listar_solo_facturas
                         End If
 
                 End Select
-            Catch ex As Exception
+            Catch ex As Exception When Not TypeOf ex Is System.Threading.ThreadAbortException
                 OnError(Me, "No se encontro la factura", ex, "")
             End Try
         End If
@@ -161,8 +161,8 @@ Partial Class mantenimiento_facturas_listar_solo_facturas
     ''' "\" keeps a sibling folder such as "PDF2" from matching the base "PDF".
     ''' </summary>
     Private Function DentroDeCarpeta(ByVal carpeta As String, ByVal ruta As String) As Boolean
-        Dim baseCompleta As String = System.IO.Path.GetFullPath(carpeta & "\")
-        Dim rutaCompleta As String = System.IO.Path.GetFullPath(ruta)
+        Dim baseCompleta As String = System.IO.Path.GetFullPath((carpeta & "\").Replace("\"c, System.IO.Path.DirectorySeparatorChar))
+        Dim rutaCompleta As String = System.IO.Path.GetFullPath(ruta.Replace("\"c, System.IO.Path.DirectorySeparatorChar))
         Return rutaCompleta.StartsWith(baseCompleta, StringComparison.OrdinalIgnoreCase)
     End Function
     ''' <summary>

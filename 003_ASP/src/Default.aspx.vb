@@ -228,6 +228,12 @@ Public Class _Default
 
 
         If Not objEmpresa Is Nothing Then
+            ' cambiar_contraseña.aspx works on these; the default access code is the RFC.
+            Session("NumEmpresa") = objEmpresa.NumEmpresa
+            Session("RazonSocial") = objEmpresa.RazonSocial
+            Session("RFC") = objEmpresa.RFC
+            Session("BDConsulta") = ddSistema1.SelectedValue.Trim()
+            Session("CambiarContraseña") = (Contraseña.Trim().ToUpper() = objEmpresa.RFC.ToUpper())
             Response.Redirect("/facturas/listado_facturas_empresa.aspx")
         Else
             Alert("Usuario y/o Contraseña incorrectos.", modVariables.TipoMensaje.Alerta, "")

@@ -14,6 +14,7 @@ Partial Class facturaespecial
         If Not Page.IsPostBack Then
             ddFormaPago.DataSource = modVariables.FiltraParametros(GlobalDTFormasPago, String.Format("BD = '{0}'", EstacionActual.BaseDatosActual), "", Nothing)
             ddFormaPago.DataBind()
+            CargaImpuestos()
             ' On the client, the submit button is relabelled and turned red as soon as it is
             ' clicked.
             btnRealizarFactura.Attributes.Add("onclick", "javascript:this.value='ESPERE.....';this.style.backgroundColor='red';")

@@ -10,42 +10,6 @@ Namespace ASP
 Partial Public Class facturaespecial_aspx
     Inherits Global.facturaespecial
 
-    '''<summary>
-    '''Control txtIncluyeIVA.
-    '''</summary>
-    '''<remarks>
-    '''Campo generado automáticamente.
-    '''Para modificarlo mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
-    '''</remarks>
-    Protected WithEvents txtIncluyeIVA As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''Control txtTasaIVA.
-    '''</summary>
-    '''<remarks>
-    '''Campo generado automáticamente.
-    '''Para modificarlo mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
-    '''</remarks>
-    Protected WithEvents txtTasaIVA As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''Control txtSubTotalSinIMP.
-    '''</summary>
-    '''<remarks>
-    '''Campo generado automáticamente.
-    '''Para modificarlo mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
-    '''</remarks>
-    Protected WithEvents txtSubTotalSinIMP As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''Control DatosFactura.
-    '''</summary>
-    '''<remarks>
-    '''Campo generado automáticamente.
-    '''Para modificarlo mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
-    '''</remarks>
-    Protected WithEvents DatosFactura As Global.System.Web.UI.WebControls.DataGrid
-
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control138(ByVal __ctrl As Control)
         Dim leading As LiteralControl = Me.__BuildControl__control139()

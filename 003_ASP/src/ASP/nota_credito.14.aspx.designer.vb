@@ -9,42 +9,6 @@ Namespace ASP
 Partial Public Class nota_credito_aspx
     Inherits Global.nota_credito
 
-    '''<summary>
-    '''dgTotalesNC control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents dgTotalesNC As Global.System.Web.UI.WebControls.DataGrid
-
-    '''<summary>
-    '''lblMensajeCancelarNotaCredito control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents lblMensajeCancelarNotaCredito As Global.System.Web.UI.WebControls.Label
-
-    '''<summary>
-    '''btnCancelar3 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents btnCancelar3 As Global.System.Web.UI.WebControls.Button
-
-    '''<summary>
-    '''btnCancelarNotaCredito control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents btnCancelarNotaCredito As Global.System.Web.UI.WebControls.Button
-
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Sub __BuildControl__control396(ByVal __ctrl As TableItemStyle)
         __ctrl.BackColor = System.Drawing.Color.FromArgb(0, 51, 153)

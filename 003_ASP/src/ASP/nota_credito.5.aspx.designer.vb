@@ -10,51 +10,6 @@ Namespace ASP
 Partial Public Class nota_credito_aspx
     Inherits Global.nota_credito
 
-    '''<summary>
-    '''Control chkAplicarEstaFactura.
-    '''</summary>
-    '''<remarks>
-    '''Campo generado automáticamente.
-    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
-    '''</remarks>
-    Protected WithEvents chkAplicarEstaFactura As Global.System.Web.UI.WebControls.CheckBox
-
-    '''<summary>
-    '''Control DatosTotales.
-    '''</summary>
-    '''<remarks>
-    '''Campo generado automáticamente.
-    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
-    '''</remarks>
-    Protected WithEvents DatosTotales As Global.System.Web.UI.WebControls.DataGrid
-
-    '''<summary>
-    '''Control lblMensajeNC.
-    '''</summary>
-    '''<remarks>
-    '''Campo generado automáticamente.
-    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
-    '''</remarks>
-    Protected WithEvents lblMensajeNC As Global.System.Web.UI.WebControls.Label
-
-    '''<summary>
-    '''Control lblFormaPago.
-    '''</summary>
-    '''<remarks>
-    '''Campo generado automáticamente.
-    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
-    '''</remarks>
-    Protected WithEvents lblFormaPago As Global.System.Web.UI.WebControls.Label
-
-    '''<summary>
-    '''Control ddFormaPago.
-    '''</summary>
-    '''<remarks>
-    '''Campo generado automáticamente.
-    '''Para modificarlo, mueva la declaración del campo del archivo del diseñador al archivo de código subyacente.
-    '''</remarks>
-    Protected WithEvents ddFormaPago As Global.System.Web.UI.WebControls.DropDownList
-
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlchkAplicarEstaFactura() As CheckBox
         Dim result As CheckBox
