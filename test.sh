@@ -1,11 +1,10 @@
 #!/bin/bash
-# Builds everything (the site, the stand-ins, the tests) and runs all tests under mono. The tests
+# Builds everything (build.sh: the site, the stand-ins, the tests) and runs all tests under mono. The tests
 # start the site themselves (start.sh) on their own ports. Ends with "N passed, N failed".
 set -e
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
 ./build.sh -nologo -v:q
-dotnet build tests/Tests.vbproj -nologo -v:q
 RUNNER="$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48" -name xunit.console.exe | head -1)"
 set +e
 (cd tests/bin && mono "$RUNNER" Tests.dll -noshadow "$@") | tee tests/bin/resultado.txt
