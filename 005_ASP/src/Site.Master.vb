@@ -33,7 +33,7 @@ Public Class MasterPage1
                 End With
 
                 ' BaseDatosC is appended after a comma only when it is set.
-                lblBDs.Text = EstacionActual.BaseDatos + If(EstacionActual.BaseDatosC IsNot Nothing, ", " + EstacionActual.BaseDatosC, "")
+                lblBDs.Text = EstacionActual.BaseDatos + If(EstacionActual.BaseDatosC <> "", ", " + EstacionActual.BaseDatosC, "")
             Catch ex As Exception
             End Try
 
