@@ -8,14 +8,6 @@ Imports System.Text.RegularExpressions
 <Collection("Sitio")>
 Public Class AutofacturaTests
 
-    Private Shared Function Campos(ParamArray Pares As String()) As Dictionary(Of String, String)
-        Dim Resultado As New Dictionary(Of String, String)
-        For i As Integer = 0 To Pares.Length - 1 Step 2
-            Resultado(Pares(i)) = Pares(i + 1)
-        Next
-        Return Resultado
-    End Function
-
     Private Shared Sub Empresa(ByVal RazonSocial As String, ByVal RFC As String)
         Sitio.Ejecutar("INSERT INTO TEmpresas (RazonSocial, Siglas, Direccion, Colonia, Estado, Ciudad, RFC, TipoEmpresa, EstadoOper, Email) " &
                        "VALUES (@p0, 'AUT', 'CALLE 9', 'CENTRO', 14, 'ZAPOPAN', @p1, 3, 1, 'cliente@correo.mx')", RazonSocial, RFC)

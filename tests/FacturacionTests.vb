@@ -8,14 +8,6 @@ Imports System.Text.RegularExpressions
 <Collection("Sitio")>
 Public Class FacturacionTests
 
-    Private Shared Function Campos(ParamArray Pares As String()) As Dictionary(Of String, String)
-        Dim Resultado As New Dictionary(Of String, String)
-        For i As Integer = 0 To Pares.Length - 1 Step 2
-            Resultado(Pares(i)) = Pares(i + 1)
-        Next
-        Return Resultado
-    End Function
-
     ''' <summary>Entra como personal de la estación.</summary>
     Private Shared Function Entrar() As Navegador
         Sitio.Ejecutar("DELETE FROM TUsuarios WHERE NumUsuario = 60")

@@ -144,3 +144,16 @@ Public Class Navegador
     End Function
 
 End Class
+
+Public Module Formularios
+
+    ''' <summary>Los campos de un formulario a partir de pares nombre, valor.</summary>
+    Public Function Campos(ParamArray Pares As String()) As Dictionary(Of String, String)
+        Dim Resultado As New Dictionary(Of String, String)
+        For i As Integer = 0 To Pares.Length - 1 Step 2
+            Resultado(Pares(i)) = Pares(i + 1)
+        Next
+        Return Resultado
+    End Function
+
+End Module

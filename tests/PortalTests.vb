@@ -4,14 +4,6 @@ Imports System.IO
 <Collection("Sitio")>
 Public Class PortalTests
 
-    Private Shared Function Campos(ParamArray Pares As String()) As Dictionary(Of String, String)
-        Dim Resultado As New Dictionary(Of String, String)
-        For i As Integer = 0 To Pares.Length - 1 Step 2
-            Resultado(Pares(i)) = Pares(i + 1)
-        Next
-        Return Resultado
-    End Function
-
     ''' <summary>El destino de __doPostBack del LinkButton Id.</summary>
     Private Shared Function Enlace(ByVal Html As String, ByVal Id As String) As String
         Return Text.RegularExpressions.Regex.Match(Html, "__doPostBack\((?:&#39;|')([^&']*\$" & Id & ")").Groups(1).Value
