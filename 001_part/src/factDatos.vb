@@ -54,6 +54,17 @@ Public MustInherit Class factDatos
         End Try
     End Function
 
+    ''' <summary>Ejecuta el comando de DataCommand; False si hubo error.</summary>
+    Protected Function Ejecutar(ByVal MensajeError As String) As Boolean
+        Try
+            objCmd.ExecuteNonQuery()
+            Return True
+        Catch ex As Exception
+            OnError(Me, MensajeError, ex, ParametrosInfo(objCmd.Parameters))
+            Return False
+        End Try
+    End Function
+
 #Region " IDisposable Support "
     Private disposedValue As Boolean
 

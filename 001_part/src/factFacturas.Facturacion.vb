@@ -473,15 +473,4 @@ Partial Public Class factFacturas
         Return mRespuestaTransaccion
     End Function
 
-    ' Ejecuta el comando en curso; False si hubo error.
-    Private Function Ejecutar(ByVal MensajeError As String) As Boolean
-        Try
-            objCmd.ExecuteNonQuery()
-            Return True
-        Catch ex As Exception
-            OnError(Me, MensajeError, ex, ParametrosInfo(objCmd.Parameters))
-            Return False
-        End Try
-    End Function
-
 End Class
