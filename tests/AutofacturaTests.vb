@@ -61,6 +61,8 @@ Public Class AutofacturaTests
         Assert.Equal("", Agregar(N, 8102, 8765))
         Assert.Contains("FOLIOS AGREGADOS: 8101, 8102", N.Html)
         Assert.Contains("$692.00", N.Html)
+        ' El IVA mostrado es el de la factura: sin el IEPS de los tickets en su base.
+        Dim IVA As String = Regex.Match(N.Html, "id=""[^""]*lblIVAF""[^>]*>([^<]*)<").Groups(1).Value
 
         N.Enviar(Campos(), "btnRealizarFactura")
         Assert.Contains("SU FACTURA ES LA", N.Html)
@@ -68,6 +70,7 @@ Public Class AutofacturaTests
         Assert.Equal(NumFactura, CInt(Sitio.Ejecutar("SELECT NumFactura FROM TMovimientos WHERE NumMov = 8102")))
         Assert.Equal(692D, CDec(Sitio.Ejecutar("SELECT Monto FROM TFacturas WHERE NumFactura = @p0 AND NumSerie = 2", NumFactura)))
         Assert.Equal(2, CInt(Sitio.Ejecutar("SELECT COUNT(*) FROM TArticulosFactura WHERE NumFactura = @p0 AND NumSerie = 2", NumFactura)))
+        Assert.Equal(Math.Round(CDec(Sitio.Ejecutar("SELECT SUM(TotalIVA) FROM TArticulosFactura WHERE NumFactura = @p0 AND NumSerie = 2", NumFactura)), 2), CDec(IVA.TrimStart("$"c)))
 
         N.Enviar(Campos(), "btnPDF")
         Assert.Equal("%PDF", Text.Encoding.ASCII.GetString(N.Bytes, 0, 4))
@@ -90,6 +93,15 @@ Public Class AutofacturaTests
         Assert.Contains("NUEVA AUTOFACTURA SA", N.Html)
         Assert.Contains("txtNumMov", N.Html)
         Assert.Equal(3, CInt(Sitio.Ejecutar("SELECT TipoEmpresa FROM TEmpresas WHERE RFC = 'NUE010101AA1' AND CodigoPostal = 45000 AND Estado = 14")))
+
+        ' Su primer código de acceso es el RFC: con él entra a sus facturas, y sin código no.
+        Dim Empresa As New Navegador()
+        Empresa.Abrir("default.aspx")
+        Empresa.Enviar(Campos("txtRFC", "NUE010101AA1", "txtCodAccesoRemLogin", ""), "btnLogin")
+        Assert.Contains("Usuario y/o Contrase", Empresa.Html)
+        Empresa.Enviar(Campos("txtRFC", "NUE010101AA1", "txtCodAccesoRemLogin", "NUE010101AA1"), "btnLogin")
+        Assert.EndsWith("listado_facturas_empresa.aspx", Empresa.Url.AbsolutePath)
+        Assert.Contains("LE SUGERIMOS QUE CAMBIE SU CONTRASE", Empresa.Html)
     End Sub
 
     <Fact>

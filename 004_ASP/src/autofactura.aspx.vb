@@ -138,6 +138,8 @@ Partial Class autofactura
                 ModoCaptura(False)
             End If
         Else
+            ' El primer código de acceso de la empresa es su RFC.
+            CCodAccesoRem.Text = CRFC.Text.Trim().ToUpper()
             Dim ofacEmpresas As New factEmpresas(EstacionActual.BaseDatosActual, EstacionActual.ServidorSQL)
             If ofacEmpresas.AddEmpresa(CRazonSocial.Text.Trim(), CSiglas.Text, CDireccion.Text.Trim(), CColonia.Text.Trim(), ToEntero(CEstado.SelectedValue), CCiudad.Text.Trim(), ToEntero(CCodigoPostal.Text),
                                        CTelefono.Text.Trim(), CFax.Text.Trim(), CRFC.Text.Trim().ToUpper(), 3, 1, CCURP.Text.Trim(), 0, CEmail.Text.Trim(), CCodAccesoRem.Text) Then
@@ -168,10 +170,11 @@ Partial Class autofactura
         ElseIf Tickets.Select("NumMov = " & NumMov).Length > 0 Then
             Alert("EL TICKET YA FUE AGREGADO", TipoMensaje.Alerta, "")
         Else
-            Dim Tasa As Decimal = TasaIVA()
+            ' Sin IVA con la regla de la factura: el IVA del renglón lo calcula ArticuloTicket.
+            Dim IVA As Decimal = CDec(factFacturas.ArticuloTicket(ofacFacturas.Movimiento, TasaIVA()).TotalIVA)
             Dim dt As DataTable = Tickets
             With ofacFacturas.Movimiento
-                dt.Rows.Add(NumMov, .Volumen, .Producto.Trim(), .Precio, .Monto, Math.Round(.Precio / (1 + Tasa / 100), 4), Math.Round(.Monto / (1 + Tasa / 100), 2))
+                dt.Rows.Add(NumMov, .Volumen, .Producto.Trim(), .Precio, .Monto, Math.Round((.Monto - IVA) / .Volumen, 4), .Monto - IVA)
             End With
             Tickets = dt
             txtNumMov.Text = ""
