@@ -4,15 +4,6 @@
 # (web/bin/*.compiled) for the compiled pages that are in the build.
 set -e
 cd "$(dirname "$0")"
-if [ -f facturas.slnx ]; then
-    dotnet build facturas.slnx "$@"
-elif [ -f facturas.sln ]; then
-    dotnet build facturas.sln "$@"
-else
-    for p in stubs/AjaxControlToolkit/AjaxControlToolkit.vbproj 001_part/src/App.vbproj 006_ASP/src/App.vbproj \
-             005_ASP/src/App.vbproj 003_ASP/src/App.vbproj; do
-        dotnet build "$p" "$@"
-    done
-fi
+dotnet build facturas.slnx "$@"
 dotnet build tools/CompiledMarkers/CompiledMarkers.vbproj
 mono tools/CompiledMarkers/bin/CompiledMarkers.exe web/bin tools/compiled-pages.txt

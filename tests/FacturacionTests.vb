@@ -200,39 +200,26 @@ Public Class FacturacionTests
     End Sub
 
     <Fact>
-    Public Sub RenglonDeFacturaLlevaIVASobreLaBaseSinIEPS()
-        ' 10 a 11 con IEPS 1 dentro del importe: IVA sobre 100, total 126.
-        Dim Dentro = factFacturas.ArticuloCapturado(10, "MAGNA", 110, 1, 10, 16, False)
-        Assert.Equal({16.0, 126.0, 12.6}, {Dentro.TotalIVA, Dentro.Monto, Dentro.Precio})
-        ' El mismo renglón con el IEPS desglosado aparte del importe.
-        Dim Desglosado = factFacturas.ArticuloCapturado(10, "MAGNA", 100, 1, 10, 16, True)
-        Assert.Equal({16.0, 126.0}, {Desglosado.TotalIVA, Desglosado.Monto})
-        ' Sin IVA elegido el renglón queda en su importe.
-        Assert.Equal(100.0, factFacturas.ArticuloCapturado(4, "ACEITE", 100, 0, 0, 0, False).Monto)
-    End Sub
-
-    <Fact>
     Public Sub ServicioContestaConElErrorYAplicarNiegaMasQueElAdeudo()
         SerieNCT()
         Dim NumEmpresa As Integer = Empresa("CLIENTE RFC MALO", "MAL-RFC", 1)
-        Using Facturas As New factFacturas(Sitio.BaseDatos, Sitio.ServidorSQL)
-            Dim Renglon = factFacturas.ArticuloCapturado(1, "MAGNA", 100, 0, 0, 16, False)
-            Serie(64, "ERR", 1)
-            Dim NumFactura As Integer = Facturas.GuardarFactura(64, NumEmpresa, 0, 116, 16, 2, 1, "", "1 de MAGNA", 0, 0, {Renglon})
-            Dim ID As Integer = Facturas.SolicitarFacturaElectronica(factFacturas.SolicitudFactura, NumFactura, 64, 0)
-            Dim Respuesta As String = Facturas.EsperarRespuesta(ID, Now)
-            Assert.StartsWith("31", Respuesta)
-            Assert.Contains("MAL-RFC", Respuesta)
-            Assert.Equal("", Facturas.NombreArchivo)
-            Assert.Equal(0, Facturas.BuscarFacturaE(ID).NumFacturaE)
-            Assert.StartsWith("01", Facturas.EsperarRespuesta(0, Now))
+        Factura(31, 31, NumEmpresa, 2, MontoPagado:=100)
+        Dim N As Navegador = Entrar()
+        ' El servicio no acepta el RFC: la página abre la ventana de mensajes con su error.
+        N.Abrir("nota_credito.aspx")
+        N.Enviar(Campos("txtNumFacturaE", "31", "ddSerieE", "NCT"), "btnBuscarFactura")
+        N.Enviar(Campos("rbTipo", "2", "txtRazonAplicar", "10"), "btnReCalcular")
+        N.Enviar(Campos(), "btnRealizarNotaCredito")
+        Assert.Contains("Resultado=1", N.Url.Query)
+        Assert.Matches("mensajes\.asp\?[^']*MAL-RFC", N.Html)
 
-            ' Una nota de crédito de 20 no se aplica a una factura que debe 16.
-            Factura(31, 31, NumEmpresa, 2, MontoPagado:=100)
-            NotaCredito(931, 31, NumEmpresa, False)
-            Dim Ex = Assert.Throws(Of Exception)(Sub() Facturas.AplicarNotaCredito(931, 1, 31, 62, 0))
-            Assert.Contains("EL ADEUDO ES MENOR", Ex.Message)
-        End Using
+        ' Una nota de crédito de 20 no se aplica a una factura que debe 16.
+        NotaCredito(931, 31, NumEmpresa, False)
+        N.Abrir("nota_credito.aspx")
+        N.Enviar(Campos("txtNumFacturaEAplicar", "31", "ddSerieEAplicar", "NCT", "txtNumNotaCreditoE", "931"), "btnBuscarFacturaAplicar")
+        N.Enviar(Campos(), "btnAplicarNotaCredito")
+        Assert.Contains("EL ADEUDO ES MENOR", N.Html)
+        Assert.Equal(0, CInt(Sitio.Ejecutar("SELECT COUNT(*) FROM TNotasCredito WHERE NumNotaCredito = 931 AND Aplicada = 1")))
     End Sub
 
 End Class

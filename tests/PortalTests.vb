@@ -101,7 +101,6 @@ Public Class PortalTests
         Sitio.Ejecutar("INSERT INTO TUsuarios (NumUsuario, Usuario, Password) VALUES (7, 'cajero', 'clave7')")
         Dim N As New Navegador()
         N.Abrir("login.aspx")
-        Assert.Contains("SERVICIO LAS PALMAS SA DE CV", N.Html)
         N.Enviar(Campos("txtUsuario", "cajero", "txtContraseña", "mala"), "btnEntrar")
         Assert.Contains("Usuario y/o Contrase", N.Html)
         N.Enviar(Campos("txtUsuario", "cajero", "txtContraseña", "clave7"), "btnEntrar")

@@ -52,25 +52,17 @@ Partial Public Class factFacturas
         Property NumFactura() As Integer
         Property NumSerie() As Integer
         Property NumEmpresa() As Integer
-        Property NumUsuario() As Integer
         Property Fecha_Emision() As Date
-        Property Concepto() As String = ""
         Property Monto() As Decimal
         ' Tasa de IVA de la factura (16 = 16%).
         Property IVA() As Decimal
         Property MontoPagado() As Decimal
-        Property Adeudo() As Decimal
         Property MontoGeneradoNC() As Decimal
         Property Cancelada() As Boolean
         ' 1 contado, 2 crédito (2 y 4 son de crédito).
         Property TipoFactura() As Integer
-        Property TipoPago() As Integer
-        Property NumCtaPago() As String = ""
-        Property SerieElectronica() As Boolean
         Property SerieE() As String = ""
         Property NumFacturaE() As Integer
-        Property NombreArchivo() As String = ""
-        Property NumMov() As Integer
         Property RazonSocial() As String = ""
         Property Direccion() As String = ""
         Property Colonia() As String = ""
@@ -97,8 +89,6 @@ Partial Public Class factFacturas
     <Serializable()>
     Public Class factProducto
         Property ENCONTRADO() As Boolean
-        Property Codigo() As String = ""
-        Property Descripcion() As String = ""
         Property Precio() As Double
         Property IEPS() As Double
     End Class
@@ -113,13 +103,11 @@ Partial Public Class factFacturas
     ''' <summary>El producto con ese código; ENCONTRADO dice si está.</summary>
     Function BuscarProducto(ByVal Codigo As String) As factProducto
         Dim Producto As New factProducto
-        DataAdapter("SELECT Codigo, Descripcion, Precio, IEPS FROM TProductos WHERE Codigo = @Codigo")
+        DataAdapter("SELECT Precio, IEPS FROM TProductos WHERE Codigo = @Codigo")
         objDA.SelectCommand.Parameters.Add("@Codigo", SqlDbType.VarChar).Value = Codigo.Trim()
         If Llenar("Ocurrió un error al consultar el Producto.") AndAlso Data.Rows.Count > 0 Then
             With Data.Rows(0)
                 Producto.ENCONTRADO = True
-                Producto.Codigo = .Item("Codigo").ToString()
-                Producto.Descripcion = .Item("Descripcion").ToString()
                 Producto.Precio = ToDouble(.Item("Precio"))
                 Producto.IEPS = ToDouble(.Item("IEPS"))
             End With
@@ -190,9 +178,8 @@ Partial Public Class factFacturas
     End Function
 
     Private Const SelectFactura As String =
-        "SELECT TF.NumFactura, TF.NumSerie, TF.NumEmpresa, TF.NumUsuario, TF.Fecha_Emision, TF.Concepto, TF.Monto, TF.IVA, " &
-        "TF.MontoPagado, TF.Adeudo, TF.MontoGeneradoNC, TF.Cancelada, TF.TipoFactura, TF.TipoPago, TF.NumCtaPago, " &
-        "TF.SerieElectronica, TF.SerieE, TF.NumFacturaE, TF.NombreArchivo, TF.NumMov, " &
+        "SELECT TF.NumFactura, TF.NumSerie, TF.NumEmpresa, TF.Fecha_Emision, TF.Monto, TF.IVA, " &
+        "TF.MontoPagado, TF.MontoGeneradoNC, TF.Cancelada, TF.TipoFactura, TF.SerieE, TF.NumFacturaE, " &
         "TE.RazonSocial, TE.Direccion, TE.Colonia, TE.Ciudad, TE.RFC, TE.Email " &
         "FROM TFacturas TF INNER JOIN TEmpresas TE ON TE.NumEmpresa = TF.NumEmpresa "
 
@@ -206,23 +193,15 @@ Partial Public Class factFacturas
             Factura.NumFactura = ToEntero(.Item("NumFactura"))
             Factura.NumSerie = ToEntero(.Item("NumSerie"))
             Factura.NumEmpresa = ToEntero(.Item("NumEmpresa"))
-            Factura.NumUsuario = ToEntero(.Item("NumUsuario"))
             Factura.Fecha_Emision = CDate(.Item("Fecha_Emision"))
-            Factura.Concepto = .Item("Concepto").ToString()
             Factura.Monto = ToDouble(.Item("Monto"))
             Factura.IVA = ToDouble(.Item("IVA"))
             Factura.MontoPagado = ToDouble(.Item("MontoPagado"))
-            Factura.Adeudo = ToDouble(.Item("Adeudo"))
             Factura.MontoGeneradoNC = ToDouble(.Item("MontoGeneradoNC"))
             Factura.Cancelada = CBool(.Item("Cancelada"))
             Factura.TipoFactura = ToEntero(.Item("TipoFactura"))
-            Factura.TipoPago = ToEntero(.Item("TipoPago"))
-            Factura.NumCtaPago = .Item("NumCtaPago").ToString()
-            Factura.SerieElectronica = CBool(.Item("SerieElectronica"))
             Factura.SerieE = .Item("SerieE").ToString()
             Factura.NumFacturaE = ToEntero(.Item("NumFacturaE"))
-            Factura.NombreArchivo = .Item("NombreArchivo").ToString()
-            Factura.NumMov = ToEntero(.Item("NumMov"))
             Factura.RazonSocial = .Item("RazonSocial").ToString()
             Factura.Direccion = .Item("Direccion").ToString()
             Factura.Colonia = .Item("Colonia").ToString()
@@ -322,7 +301,7 @@ Partial Public Class factFacturas
     ''' IEPS dentro si no se desglosa). El IVA se calcula sobre el importe sin IEPS; Monto y Precio
     ''' llevan todos los impuestos.
     ''' </summary>
-    Public Shared Function ArticuloCapturado(ByVal Cantidad As Double, ByVal Descripcion As String, ByVal Importe As Double, ByVal IEPS As Double,
+    Private Shared Function ArticuloCapturado(ByVal Cantidad As Double, ByVal Descripcion As String, ByVal Importe As Double, ByVal IEPS As Double,
                                              ByVal TotalIEPS As Double, ByVal TasaIVA As Double, ByVal IEPSDesglosado As Boolean) As factArticulosFactura
         Dim Articulo As New factArticulosFactura
         Dim Base As Double = If(IEPSDesglosado, Importe, Importe - TotalIEPS)
@@ -362,7 +341,7 @@ Partial Public Class factFacturas
     ''' de la serie; SerieE es la de la serie y NumFacturaE queda en 0 hasta que el servicio la timbra.
     ''' Devuelve NumFactura, 0 si no se pudo.
     ''' </summary>
-    Function GuardarFactura(ByVal NumSerie As Integer, ByVal NumEmpresa As Integer, ByVal NumUsuario As Integer, ByVal Monto As Decimal, ByVal TasaIVA As Decimal,
+    Private Function GuardarFactura(ByVal NumSerie As Integer, ByVal NumEmpresa As Integer, ByVal NumUsuario As Integer, ByVal Monto As Decimal, ByVal TasaIVA As Decimal,
                             ByVal TipoFactura As Integer, ByVal TipoPago As Integer, ByVal NumCtaPago As String, ByVal Concepto As String,
                             ByVal EnviarCorreo As Integer, ByVal NumMov As Integer, ByVal Articulos As factArticulosFactura()) As Integer
         DataAdapter("SELECT Descripcion, (SELECT COALESCE(MAX(NumFactura), 0) FROM TFacturas WHERE NumSerie = @NumSerie) + 1 AS NumFactura " &
@@ -423,7 +402,7 @@ Partial Public Class factFacturas
     ''' NumDocumento de la serie NumSerie. Devuelve el ID de la solicitud (también en NumTransaccion),
     ''' 0 si no se pudo.
     ''' </summary>
-    Function SolicitarFacturaElectronica(ByVal TipoSolicitud As Integer, ByVal NumDocumento As Integer, ByVal NumSerie As Integer, ByVal EnviarCorreo As Integer) As Integer
+    Private Function SolicitarFacturaElectronica(ByVal TipoSolicitud As Integer, ByVal NumDocumento As Integer, ByVal NumSerie As Integer, ByVal EnviarCorreo As Integer) As Integer
         mNumTransaccion = 0
         DataAdapter("INSERT INTO TSolicitudesFE (TipoSolicitud, NumDocumento, NumSerie, EnviarCorreo, Estado, Respuesta, FechaSolicitud) " &
                     "VALUES (@TipoSolicitud, @NumDocumento, @NumSerie, @EnviarCorreo, 0, '', @FechaSolicitud) " &

@@ -6,16 +6,13 @@ Partial Public Class factFacturas
 
     ''' <summary>Un ticket de venta. Producto es la descripción del producto; IEPS la cuota por unidad.</summary>
     Public Class factMovimiento
-        Property NumMov As Integer
         Property CodigoTicket As Integer
-        Property Fecha As Date
         Property Producto As String = ""
         Property Volumen As Decimal
         Property Precio As Decimal
         Property Monto As Decimal
         Property IEPS As Decimal
         Property NumFactura As Integer
-        Property NumSerie As Integer
     End Class
 
     ''' <summary>El ticket que cargó CargarTicket.</summary>
@@ -27,7 +24,7 @@ Partial Public Class factFacturas
     ''' </summary>
     Function CargarTicket(ByVal NumMov As Integer, ByVal CodigoTicket As Integer, ByVal SinFacturar As Integer) As Boolean
         mEstadoTransaccion = ""
-        DataAdapter("SELECT TM.NumMov, TM.CodigoTicket, TM.Fecha, TP.Descripcion as Producto, TM.Volumen, TM.Precio, TM.Monto, TP.IEPS, TM.NumFactura, TM.NumSerie " &
+        DataAdapter("SELECT TM.CodigoTicket, TP.Descripcion as Producto, TM.Volumen, TM.Precio, TM.Monto, TP.IEPS, TM.NumFactura " &
                     "FROM TMovimientos TM " &
                     "INNER JOIN TProductos TP ON TM.Producto = TP.Codigo " &
                     "WHERE TM.NumMov = @NumMov " &
@@ -42,16 +39,13 @@ Partial Public Class factFacturas
 
         With Data.Rows(0)
             Movimiento = New factMovimiento
-            Movimiento.NumMov = ToEntero(.Item("NumMov"))
             Movimiento.CodigoTicket = ToEntero(.Item("CodigoTicket"))
-            Movimiento.Fecha = CDate(.Item("Fecha"))
             Movimiento.Producto = .Item("Producto").ToString()
             Movimiento.Volumen = CDec(.Item("Volumen"))
             Movimiento.Precio = CDec(.Item("Precio"))
             Movimiento.Monto = CDec(.Item("Monto"))
             Movimiento.IEPS = CDec(.Item("IEPS"))
             Movimiento.NumFactura = ToEntero(.Item("NumFactura"))
-            Movimiento.NumSerie = ToEntero(.Item("NumSerie"))
         End With
         If SinFacturar = 1 AndAlso Movimiento.NumFactura <> 0 Then
             mEstadoTransaccion = "EL TICKET YA FUE FACTURADO"

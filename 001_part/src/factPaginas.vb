@@ -39,9 +39,17 @@ Public Class factPaginas
     ''' <summary>Los impuestos de la base de datos BD.</summary>
     Public ReadOnly Property GlobalDTImpuestos(ByVal BD As String) As DataTable
         Get
-            Return FiltraParametros(CType(Application("GlobalDTImpuestos"), DataTable), String.Format("BD = '{0}'", BD.Replace("'", "''")), "", Nothing)
+            Return FiltraParametros(CType(Application("GlobalDTImpuestos"), DataTable), String.Format("BD = '{0}'", BD), "", Nothing)
         End Get
     End Property
+
+    ' Una sesión nueva (al salir, o al vencer) no tiene estación: login.aspx la pone y regresa.
+    Protected Overrides Sub OnPreInit(ByVal e As EventArgs)
+        If Session("Estacion") Is Nothing Then
+            Response.Redirect(System.Web.Security.FormsAuthentication.LoginUrl & "?ReturnUrl=" & Server.UrlEncode(Request.Path))
+        End If
+        MyBase.OnPreInit(e)
+    End Sub
 
     Public Sub Alert(ByVal Mensaje As String, ByVal Tipo As TipoMensaje, ByVal UrlDestino As String)
         modVariables.Alert(Me, Mensaje, Tipo, UrlDestino)

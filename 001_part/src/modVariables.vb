@@ -2,7 +2,6 @@ Imports System.Data.SqlClient
 Imports System.Globalization
 Imports System.IO
 Imports System.Xml
-Imports System.Collections.Generic
 
 ''' <summary>
 ''' Funciones de uso general: conversiones, filtros de tablas, mensajes al usuario y registro de
@@ -57,7 +56,6 @@ Public Module modVariables
     ''' Columnas, sólo esas columnas.
     ''' </summary>
     Public Function FiltraParametros(ByVal Tabla As DataTable, ByVal Filtro As String, ByVal Orden As String, ByVal Columnas As String()) As DataTable
-        If Tabla Is Nothing Then Return New DataTable()
         Dim Vista As New DataView(Tabla, Filtro, Orden, DataViewRowState.CurrentRows)
         If Columnas Is Nothing Then
             Return Vista.ToTable()

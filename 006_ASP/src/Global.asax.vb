@@ -161,8 +161,6 @@ Public Class global_asax
     Public Sub Session_Start(sender As Object, e As EventArgs)
         ' Code that runs when a new Session is started
         Session("defaultTab") = 0 'Primera pestaña activa
-        ' The master page shows the station of the session; login.aspx replaces it by database.
-        Session("Estacion") = Application("Estacion")
 
     End Sub
 
