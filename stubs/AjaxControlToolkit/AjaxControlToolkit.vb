@@ -3,10 +3,10 @@
 '   ToolkitScriptManager (a ScriptManager with CombineScripts, and EnableHistory /
 '     EnableSecureHistoryState, which Mono's ScriptManager lacks),
 '   ModalPopupExtender (TargetControlID, PopupControlID, BackgroundCssClass, DropShadow,
-'     OkControlID, CancelControlID; a small inline script shows the popup panel when the
-'     target is clicked and hides it on OK/Cancel; Show/Hide do it from the server),
+'     OkControlID; a small inline script shows the popup panel when the target is clicked and
+'     hides it on OK; Show/Hide do it from the server),
 '   ValidatorCalloutExtender (PopupPosition; renders nothing, the validator shows its own text),
-'   the enum ValidatorCalloutPosition.
+'   the enum ValidatorCalloutPosition (Right, Left).
 Namespace AjaxControlToolkit
 
     Public Class ToolkitScriptManager
@@ -20,10 +20,6 @@ Namespace AjaxControlToolkit
     Public Enum ValidatorCalloutPosition
         Right = 0
         Left = 1
-        BottomLeft = 2
-        BottomRight = 3
-        TopLeft = 4
-        TopRight = 5
     End Enum
 
     Public Class ValidatorCalloutExtender
@@ -47,7 +43,6 @@ Namespace AjaxControlToolkit
         Public Property BackgroundCssClass As String
         Public Property DropShadow As Boolean
         Public Property OkControlID As String
-        Public Property CancelControlID As String
 
         Private mostrar As Boolean
 
@@ -90,7 +85,6 @@ Namespace AjaxControlToolkit
                 "function hide(){f.style.display='none';p.style.display='none';return false;}" &
                 "if(t){t.onclick=show;}" &
                 "var o=document.getElementById('" & IdCliente(OkControlID) & "');if(o){o.addEventListener('click',hide);}" &
-                "var c=document.getElementById('" & IdCliente(CancelControlID) & "');if(c){c.addEventListener('click',hide);}" &
                 If(mostrar, "if(document.readyState==='loading'){document.addEventListener('DOMContentLoaded',show);}else{show();}", "") &
                 "})();</script>")
         End Sub

@@ -14,13 +14,13 @@ Imports Mono.Data.Sqlite
 Public Class Catalog
     Public Name As String
     Public Conn As SqliteConnection
-    ''' <summary>Held while a batch runs (and across an open transaction).</summary>
+    ''' <summary>Held while a batch runs.</summary>
     Public ReadOnly Gate As New Object()
     ''' <summary>Column name (upper case) → True when it is a character column in every table that has it.</summary>
     Public TextCols As New Dictionary(Of String, Boolean)
     ''' <summary>Column name (upper case) → True when it is a decimal/numeric/money column in every table that has it.</summary>
     Public DecCols As New Dictionary(Of String, Boolean)
-    ''' <summary>Tables with an identity column (inserts there set @@IDENTITY / SCOPE_IDENTITY()).</summary>
+    ''' <summary>Tables with an identity column (inserts there set @@IDENTITY).</summary>
     Public IdentityTables As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
 
     Sub RefreshColumns()
@@ -100,7 +100,7 @@ Public Module Catalogs
         Dim tmp = file & ".new"
         If IO.File.Exists(tmp) Then IO.File.Delete(tmp)
         Dim cat As New Catalog() With {.Name = name, .Conn = Connect(tmp)}
-        Dim ex As New Executor(cat) With {.Creating = True}
+        Dim ex As New Executor(cat)
         Dim errors = 0
         Using cmd = cat.Conn.CreateCommand()
             cmd.CommandText = "BEGIN"

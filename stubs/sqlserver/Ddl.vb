@@ -4,7 +4,7 @@
 ' AUTOINCREMENT (another primary key of that table becomes UNIQUE); PRIMARY KEY inline, composite or as a
 ' named CONSTRAINT, CLUSTERED/NONCLUSTERED dropped; DEFAULT (expr) incl. GETDATE(); NULL/NOT NULL; UNIQUE;
 ' char/varchar/nchar/nvarchar/text columns COLLATE NOCASE like SQL Server's default collation; CHECK,
-' FOREIGN KEY/REFERENCES and COLLATE clauses dropped) and DROP TABLE [IF EXISTS].
+' FOREIGN KEY/REFERENCES and COLLATE clauses dropped).
 Imports System.Text
 
 Public Module Ddl
@@ -160,11 +160,4 @@ Public Module Ddl
         Next
         Return names
     End Function
-
-    Sub Drop(ex As Executor, t As List(Of Tok))
-        If t.Count < 3 OrElse t(1).U <> "TABLE" Then Throw New TsqlError(156, "Only DROP TABLE is supported by the stand-in.")
-        Dim ifExists = t(2).U = "IF"
-        ex.Exec("DROP TABLE " & If(ifExists, "IF EXISTS ", "") & Translator.Q(LastName(t, If(ifExists, 4, 2), t.Count)))
-        ex.Cat.RefreshColumns()
-    End Sub
 End Module

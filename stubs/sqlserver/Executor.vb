@@ -1,13 +1,11 @@
 ' Stand-in for Microsoft SQL Server for this project (SQL Server is not available here).
 ' This file covers running a T-SQL batch: statement by statement (Tsql.vb translates them) against the
-' catalog's SQLite connection, holding the catalog's lock while the batch runs (and across an open
-' transaction); the batch's variables and parameters, SELECT @x = ..., DECLARE, SET, IF, transactions,
-' @@IDENTITY / SCOPE_IDENTITY() (inserts into tables with an identity), result sets, row counts, and
-' SQLite errors as SQL Server's (208 invalid object, 207 invalid column, 515 NULL, 2627 duplicate key,
-' 102 syntax, 137 undeclared variable).
+' catalog's SQLite connection, holding the catalog's lock while the batch runs; the batch's variables
+' and parameters, SELECT @x = ..., DECLARE, SET, @@IDENTITY (inserts into tables with an identity),
+' result sets, row counts, and SQLite errors as SQL Server's (208 invalid object, 207 invalid column,
+' 515 NULL, 2627 duplicate key, 102 syntax, 137 undeclared variable).
 Imports System.Globalization
 Imports System.Text.RegularExpressions
-Imports System.Threading
 Imports Mono.Data.Sqlite
 
 ''' <summary>Runs T-SQL batches of one connection against its catalog.</summary>
@@ -15,18 +13,10 @@ Public Class Executor
     Public Cat As Catalog
     Public Vars As New Dictionary(Of String, SqlVar)(StringComparer.OrdinalIgnoreCase)
     Public DateDmy As Boolean
-    Public NoCount As Boolean
     Public LastIdentity As Object
-    Public RowCount As Long
-    Public TranDepth As Integer
-    Public Creating As Boolean
 
     Private OnResult As Action(Of ResultSet)
     Private OnCount As Action(Of Integer, Integer)
-
-    Private Class ReturnSignal
-        Inherits Exception
-    End Class
 
     Sub New(cat As Catalog)
         Me.Cat = cat
@@ -34,7 +24,6 @@ Public Class Executor
 
     Sub ResetSession()
         DateDmy = False
-        NoCount = False
     End Sub
 
     ''' <summary>True when the batch defines a function, procedure or trigger (the stand-in skips those).</summary>
@@ -58,9 +47,9 @@ Public Class Executor
             Vars = New Dictionary(Of String, SqlVar)(params, StringComparer.OrdinalIgnoreCase)
             Try
                 If IsRoutineBatch(sql) Then Return True
-                RunList(Parser.ParseBatch(Lexer.Tokenize(sql)))
-                Return True
-            Catch ex As ReturnSignal
+                For Each s In Parser.ParseBatch(Lexer.Tokenize(sql))
+                    RunSimple(s)
+                Next
                 Return True
             Catch ex As TsqlError
                 onError(ex.Number, ex.Message)
@@ -75,29 +64,6 @@ Public Class Executor
         End SyncLock
     End Function
 
-    Private Sub RunList(list As List(Of Stmt))
-        For Each s In list
-            RunStmt(s)
-        Next
-    End Sub
-
-    Private Sub RunStmt(s As Stmt)
-        Select Case s.Kind
-            Case "BLOCK"
-                RunList(s.Body)
-            Case "IF"
-                Dim tr As New Translator(Me)
-                Dim v = Scalar("SELECT CASE WHEN " & tr.Sql(s.Cond, 0, s.Cond.Count) & " THEN 1 ELSE 0 END", tr)
-                If Convert.ToInt64(v) = 1 Then
-                    RunStmt(s.ThenS)
-                ElseIf s.ElseS IsNot Nothing Then
-                    RunStmt(s.ElseS)
-                End If
-            Case Else
-                RunSimple(s.Toks)
-        End Select
-    End Sub
-
     Private Sub RunSimple(t As List(Of Tok))
         Dim head = t(0).U
         Select Case head
@@ -106,12 +72,6 @@ Public Class Executor
             Case "DECLARE" : RunDeclare(t)
             Case "SET" : RunSet(t)
             Case "CREATE" : Ddl.Create(Me, t)
-            Case "DROP" : Ddl.Drop(Me, t)
-            Case "BEGIN" : BeginTran()
-            Case "COMMIT" : CommitTran()
-            Case "ROLLBACK" : RollbackTran()
-            Case "PRINT", "USE", "GO"
-            Case "RETURN" : Throw New ReturnSignal()
             Case "EXEC", "EXECUTE"
                 Throw New TsqlError(2812, "Could not find stored procedure '" & If(t.Count > 1, t(1).T, "") & "'.")
             Case Else
@@ -173,7 +133,6 @@ Public Class Executor
                     Assign(assigned(c), row(c))
                 Next
             Next
-            RowCount = rs.Rows.Count
         Else
             Dim hints = SelectHints(kept)
             Dim listHints = Translator.ListHints(trItems)
@@ -182,13 +141,11 @@ Public Class Executor
                     If hints(h) Is Nothing Then hints(h) = listHints(h)
                 Next
             End If
-            Dim rs = Query(sql, tr, hints)
-            RowCount = rs.Rows.Count
-            OnResult(rs)
+            OnResult(Query(sql, tr, hints))
         End If
     End Sub
 
-    ''' <summary>The SQL Server type of select-list items that are a bare variable, @@IDENTITY or SCOPE_IDENTITY().</summary>
+    ''' <summary>The SQL Server type of select-list items that are a bare variable or @@IDENTITY.</summary>
     Private Function SelectHints(t As List(Of Tok)) As List(Of String)
         Dim hints As New List(Of String)
         Dim k = 1
@@ -208,7 +165,7 @@ Public Class Executor
             Dim v As SqlVar = Nothing
             If f.K = TK.Var AndAlso aliasOnly AndAlso Vars.TryGetValue(f.T.Substring(1), v) Then
                 hints.Add(v.TypeName)
-            ElseIf (f.U = "@@IDENTITY" AndAlso aliasOnly) OrElse (f.U = "SCOPE_IDENTITY" AndAlso n >= 3 AndAlso t(r(0) + 2).K = TK.RP AndAlso (n = 3 OrElse n = 4 OrElse t(r(0) + 3).U = "AS")) Then
+            ElseIf f.U = "@@IDENTITY" AndAlso aliasOnly Then
                 hints.Add("numeric")
             Else
                 hints.Add(Nothing)
@@ -229,13 +186,12 @@ Public Class Executor
             sql = tr.Sql(t, 0, t.Count)
         End If
         Dim n = NonQuery(sql, tr)
-        RowCount = n
         If head = "INSERT" AndAlso n > 0 Then
             Dim k = 1
             While k < t.Count AndAlso (t(k).U = "INTO" OrElse t(k).U = "DBO" OrElse t(k).K = TK.Dot) : k += 1 : End While
             If k < t.Count AndAlso Cat.IdentityTables.Contains(t(k).T) Then LastIdentity = Scalar("SELECT last_insert_rowid()", New Translator(Me))
         End If
-        If Not NoCount Then OnCount(n, If(head = "INSERT", &HC3, If(head = "UPDATE", &HC5, &HC4)))
+        OnCount(n, If(head = "INSERT", &HC3, If(head = "UPDATE", &HC5, &HC4)))
     End Sub
 
     Private Sub RunDeclare(t As List(Of Tok))
@@ -282,8 +238,6 @@ Public Class Executor
         Dim arg = If(t.Count > 2, t(2).U, "")
         Select Case opt
             Case "DATEFORMAT" : DateDmy = (arg = "DMY" OrElse arg = "DYM")
-            Case "LANGUAGE" : DateDmy = Not (arg.StartsWith("US") OrElse arg.StartsWith("ENGLISH"))
-            Case "NOCOUNT" : NoCount = (arg = "ON")
         End Select
         ' IDENTITY_INSERT (SQLite takes explicit identity values anyway), ANSI_*, XACT_ABORT ...: nothing to do
     End Sub
@@ -315,40 +269,6 @@ Public Class Executor
             End If
         Catch ex As Exception
             Throw New TsqlError(245, "Conversion failed when converting the value '" & TdsValues.ValueToText(value) & "' to data type " & ty & ".")
-        End Try
-    End Sub
-
-    ' ---------- transactions ----------
-
-    Sub BeginTran()
-        If Creating Then Return
-        Monitor.Enter(Cat.Gate)
-        If TranDepth = 0 Then Exec("BEGIN")
-        TranDepth += 1
-    End Sub
-
-    Sub CommitTran()
-        If Creating Then Return
-        If TranDepth = 0 Then Throw New TsqlError(3902, "The COMMIT TRANSACTION request has no corresponding BEGIN TRANSACTION.")
-        TranDepth -= 1
-        If TranDepth = 0 Then Exec("COMMIT")
-        Monitor.Exit(Cat.Gate)
-    End Sub
-
-    Sub RollbackTran()
-        If Creating Then Return
-        If TranDepth = 0 Then Throw New TsqlError(3903, "The ROLLBACK TRANSACTION request has no corresponding BEGIN TRANSACTION.")
-        Exec("ROLLBACK")
-        While TranDepth > 0
-            TranDepth -= 1
-            Monitor.Exit(Cat.Gate)
-        End While
-    End Sub
-
-    Sub Close()
-        Try
-            If TranDepth > 0 Then RollbackTran()
-        Catch ex As Exception
         End Try
     End Sub
 

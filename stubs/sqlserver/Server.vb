@@ -3,7 +3,7 @@
 ' speaks the part of TDS 7.4 that System.Data.SqlClient uses: PRELOGIN (answered with encryption
 ' not supported), LOGIN7 (Initial Catalog chooses the catalog; any user/password is accepted),
 ' LOGINACK + ENVCHANGE (database, packet size, collation), SQL batches, RPC sp_executesql with typed
-' parameters, transaction manager requests (SqlTransaction), attention; and the replies:
+' parameters, attention; and the replies:
 ' COLMETADATA, ROW, DONE / DONEINPROC / DONEPROC with row counts, RETURNSTATUS and ERROR tokens.
 ' Usage: mono sqlserver.exe <port> <dataFolder> <schemaFolder>
 Imports System.IO
@@ -153,7 +153,6 @@ Public Class Session
                     Case &H10 : Login(msg)
                     Case &H1 : SqlBatch(msg, status)
                     Case &H3 : Rpc(msg, status)
-                    Case &HE : TransactionRequest(msg)
                     Case &H6 ' attention: nothing runs asynchronously, acknowledge it
                         Dim o As New TdsOut()
                         WriteDone(o, &HFD, &H20, 0)
@@ -168,7 +167,6 @@ Public Class Session
         Catch ex As Exception
             Console.Error.WriteLine("sqlserver: session error: " & ex.ToString())
         Finally
-            If Exec IsNot Nothing Then Exec.Close()
             Client.Close()
         End Try
     End Sub
@@ -370,37 +368,6 @@ Public Class Session
         Output.U8(&H79) : Output.I32(0)          ' RETURNSTATUS
         WriteDone(Output, &HFE, If(ok, 0, 2), 0)  ' DONEPROC
         Send(&H4, Output.ToArray())
-    End Sub
-
-    Private Sub TransactionRequest(msg As Byte())
-        Dim r As New TdsIn(msg)
-        SkipAllHeaders(r)
-        Dim req = r.U16()
-        Dim o As New TdsOut()
-        Dim desc = New Byte() {1, 0, 0, 0, 0, 0, 0, 0}
-        Try
-            Select Case req
-                Case 5 ' begin
-                    Exec.BeginTran()
-                    o.U8(&HE3) : o.U16(1 + 1 + 8 + 1) : o.U8(8) : o.U8(8) : o.Bytes(desc) : o.U8(0)
-                Case 7, 8 ' commit, rollback
-                    If req = 7 Then Exec.CommitTran() Else Exec.RollbackTran()
-                    o.U8(&HE3) : o.U16(1 + 1 + 1 + 8) : o.U8(If(req = 7, 9, 10)) : o.U8(0) : o.U8(8) : o.Bytes(desc)
-                    ' a commit/rollback that begins a new transaction at once
-                    Dim nameLen = r.U8()
-                    r.P += nameLen * 2
-                    r.U8()
-                    If Not r.AtEnd AndAlso (r.U8() And 1) <> 0 Then
-                        Exec.BeginTran()
-                        o.U8(&HE3) : o.U16(1 + 1 + 8 + 1) : o.U8(8) : o.U8(8) : o.Bytes(desc) : o.U8(0)
-                    End If
-            End Select
-            WriteDone(o, &HFD, 0, 0)
-        Catch ex As Exception
-            WriteError(o, 3902, ex.Message)
-            WriteDone(o, &HFD, 2, 0)
-        End Try
-        Send(&H4, o.ToArray())
     End Sub
 
     ' ---- replies from the executor ----

@@ -5,18 +5,16 @@
 ' the project's SQL uses:
 '   statements: SELECT (incl. SELECT @x = expr [FROM ...]), INSERT [INTO] ... VALUES (...), (...) /
 '     INSERT ... SELECT, UPDATE ... SET ... WHERE, DELETE [FROM], DECLARE @x type [= expr],
-'     SET @x = expr (and +=, -=), SET DATEFORMAT dmy|mdy, SET LANGUAGE, SET NOCOUNT, SET IDENTITY_INSERT and
-'     other SET options (ignored), IF cond stmt [ELSE stmt], BEGIN ... END, BEGIN TRAN / COMMIT / ROLLBACK,
-'     PRINT / USE (ignored), RETURN, CREATE TABLE and DROP TABLE (Ddl.vb); CREATE FUNCTION/PROCEDURE/TRIGGER
-'     batches are skipped (FE_ValidaRFC is built in).
+'     SET @x = expr (and +=, -=), SET DATEFORMAT dmy|mdy, SET IDENTITY_INSERT and other SET options
+'     (ignored), CREATE TABLE (Ddl.vb); CREATE FUNCTION/PROCEDURE/TRIGGER batches are skipped
+'     (FE_ValidaRFC is built in).
 '   expressions: [brackets] and dbo. prefixes, N'...' literals, TOP n / TOP (n) (also in subqueries) to
 '     LIMIT, + on strings to || (a string literal, a char column, a char variable or parameter, a string
 '     function), @variables and sp_executesql parameters (bound as SQLite parameters; a '@x' inside a
-'     string literal stays text), @@IDENTITY / SCOPE_IDENTITY(), @@ROWCOUNT, @@TRANCOUNT, GETDATE(),
-'     ISNULL, SUBSTRING, LEN, LEFT, RIGHT, YEAR/MONTH/DAY, CONVERT(type, x [, style]), CAST(x AS type),
-'     dbo.FE_ValidaRFC; string comparisons get COLLATE NOCASE (case-insensitive); dates are kept as text
-'     'yyyy-MM-dd HH:mm:ss', and 'dd/MM/yyyy [HH:mm[:ss]]' strings are read day-first after SET DATEFORMAT
-'     dmy (month-first otherwise).
+'     string literal stays text), @@IDENTITY, GETDATE(), ISNULL, SUBSTRING, LEN, LEFT, RIGHT,
+'     CAST(x AS type), dbo.FE_ValidaRFC; string comparisons get COLLATE NOCASE (case-insensitive); dates
+'     are kept as text 'yyyy-MM-dd HH:mm:ss', and 'dd/MM/yyyy [HH:mm[:ss]]' strings are read day-first
+'     after SET DATEFORMAT dmy (month-first otherwise).
 Imports System.Globalization
 Imports System.Text
 Imports System.Text.RegularExpressions
@@ -142,74 +140,24 @@ Public Module Lexer
     End Function
 End Module
 
-''' <summary>A parsed statement: a simple statement (its tokens), an IF, or a BEGIN ... END block.</summary>
-Public Class Stmt
-    Public Kind As String = "SIMPLE"
-    Public Toks As List(Of Tok)
-    Public Cond As List(Of Tok)
-    Public ThenS As Stmt
-    Public ElseS As Stmt
-    Public Body As List(Of Stmt)
-End Class
-
 Public Module Parser
-    Private ReadOnly StartKw As New HashSet(Of String) From {"SELECT", "INSERT", "UPDATE", "DELETE", "DECLARE", "SET", "IF", "BEGIN",
-        "END", "ELSE", "PRINT", "EXEC", "EXECUTE", "RETURN", "CREATE", "DROP", "ALTER", "TRUNCATE", "WHILE", "COMMIT", "ROLLBACK", "USE"}
+    Private ReadOnly StartKw As New HashSet(Of String) From {"SELECT", "INSERT", "UPDATE", "DELETE", "DECLARE", "SET",
+        "EXEC", "EXECUTE", "CREATE", "ALTER", "TRUNCATE", "WHILE"}
 
-    Function ParseBatch(t As List(Of Tok)) As List(Of Stmt)
+    ''' <summary>The statements of a batch, each as its tokens.</summary>
+    Function ParseBatch(t As List(Of Tok)) As List(Of List(Of Tok))
+        Dim list As New List(Of List(Of Tok))
         Dim i = 0
-        Return ParseList(t, i, False)
-    End Function
-
-    Private Function ParseList(t As List(Of Tok), ByRef i As Integer, untilEnd As Boolean) As List(Of Stmt)
-        Dim list As New List(Of Stmt)
         While i < t.Count
             If t(i).K = TK.Semi Then
                 i += 1
-            ElseIf untilEnd AndAlso t(i).U = "END" Then
-                i += 1
-                Exit While
             Else
-                list.Add(ParseStmt(t, i))
+                Dim j = StatementEnd(t, i, t(i).U)
+                list.Add(t.GetRange(i, j - i))
+                i = j
             End If
         End While
         Return list
-    End Function
-
-    Private Function ParseStmt(t As List(Of Tok), ByRef i As Integer) As Stmt
-        Dim u = t(i).U
-        Dim s As New Stmt()
-        If u = "IF" AndAlso t(i).K = TK.Word Then
-            Dim e = StatementEnd(t, i, "IF")
-            s.Kind = "IF"
-            s.Cond = t.GetRange(i + 1, e - i - 1)
-            i = e
-            If i >= t.Count Then Throw New TsqlError(102, "Incorrect syntax near the end of the IF statement.")
-            s.ThenS = ParseStmt(t, i)
-            While i < t.Count AndAlso t(i).K = TK.Semi : i += 1 : End While
-            If i < t.Count AndAlso t(i).U = "ELSE" Then
-                i += 1
-                s.ElseS = ParseStmt(t, i)
-            End If
-            Return s
-        End If
-        If u = "BEGIN" AndAlso i + 1 < t.Count AndAlso Not {"TRAN", "TRANSACTION"}.Contains(t(i + 1).U) Then
-            i += 1
-            s.Kind = "BLOCK"
-            s.Body = ParseList(t, i, True)
-            Return s
-        End If
-        Dim j = StatementEnd(t, i, u)
-        If u = "BEGIN" OrElse u = "COMMIT" OrElse u = "ROLLBACK" Then
-            ' BEGIN TRAN[SACTION] [name] / COMMIT [TRAN[SACTION]] [name]
-            j = i + 1
-            If j < t.Count AndAlso {"TRAN", "TRANSACTION", "WORK"}.Contains(t(j).U) Then j += 1
-            If j < t.Count AndAlso (t(j).K = TK.Ident OrElse (t(j).K = TK.Word AndAlso Not StartKw.Contains(t(j).U))) Then j += 1
-        End If
-        If j <= i Then j = i + 1
-        s.Toks = t.GetRange(i, j - i)
-        i = j
-        Return s
     End Function
 
     ''' <summary>Index of the token after the statement that starts at <paramref name="start"/>.</summary>
@@ -265,7 +213,7 @@ Public Class Translator
     Private Shared ReadOnly NotOperand As New HashSet(Of String) From {"SELECT", "FROM", "WHERE", "AND", "OR", "NOT", "IN", "IS", "LIKE",
         "ON", "JOIN", "INNER", "LEFT", "RIGHT", "OUTER", "FULL", "CROSS", "AS", "BY", "ORDER", "GROUP", "HAVING", "CASE", "WHEN", "THEN",
         "ELSE", "INTO", "VALUES", "SET", "UPDATE", "INSERT", "DELETE", "DISTINCT", "TOP", "UNION", "ALL", "EXISTS", "BETWEEN", "ASC",
-        "DESC", "LIMIT", "COLLATE", "ESCAPE", "WITH", "RETURN", "PRINT", "DEFAULT", "PRIMARY", "KEY", "REFERENCES", "TABLE"}
+        "DESC", "LIMIT", "COLLATE", "ESCAPE", "WITH", "DEFAULT", "PRIMARY", "KEY", "REFERENCES", "TABLE"}
     Private Shared ReadOnly StrFuncs As New HashSet(Of String) From {"LTRIM", "RTRIM", "UPPER", "LOWER", "REPLACE"}
     Private Shared ReadOnly DmyRx As New Regex("^\s*(\d{1,2})[/.-](\d{1,2})[/.-](\d{4})(?:\s+(\d{1,2}):(\d{2})(?::(\d{2})(?:\.(\d{1,3}))?)?)?\s*$")
 
@@ -465,9 +413,7 @@ Public Class Translator
                 Case TK.GVar
                     Select Case k.U
                         Case "@@IDENTITY" : items.Add(New Item(Bind(Ex.LastIdentity), True))
-                        Case "@@ROWCOUNT" : items.Add(New Item(Bind(Ex.RowCount), True))
                         Case "@@ERROR" : items.Add(New Item("0", True))
-                        Case "@@TRANCOUNT" : items.Add(New Item(Bind(Ex.TranDepth), True))
                         Case Else : Throw New TsqlError(137, "Global variable " & k.T & " is not supported by the stand-in.")
                     End Select
                     i += 1
@@ -545,7 +491,7 @@ Public Class Translator
         Dim args As New List(Of String)
         Dim strs As New List(Of Boolean)
         Dim anyDec = False
-        If u <> "CAST" AndAlso u <> "CONVERT" Then
+        If u <> "CAST" Then
             For Each r In ranges
                 Dim its = Tr(t, r(0), r(1))
                 args.Add(JoinItems(its))
@@ -553,12 +499,12 @@ Public Class Translator
                 If its.Any(Function(x) x.IsDec) Then anyDec = True
             Next
         End If
-        Dim fr = FuncBody(u, name, t, a, b, ranges, args, strs)
+        Dim fr = FuncBody(u, name, t, a, b, args, strs)
         If anyDec AndAlso {"SUM", "MIN", "MAX", "AVG", "ISNULL", "COALESCE", "ROUND", "ABS"}.Contains(u) AndAlso Not fr.IsStr Then fr.IsDec = True
         Return fr
     End Function
 
-    Private Function FuncBody(u As String, name As String, t As List(Of Tok), a As Integer, b As Integer, ranges As List(Of Integer()),
+    Private Function FuncBody(u As String, name As String, t As List(Of Tok), a As Integer, b As Integer,
                               args As List(Of String), strs As List(Of Boolean)) As Item
         Dim A0 = If(args.Count > 0, args(0), ""), A1 = If(args.Count > 1, args(1), "")
         Select Case u
@@ -569,14 +515,7 @@ Public Class Translator
             Case "LEFT" : Return New Item("SUBSTR(" & A0 & ", 1, " & A1 & ")", True, True)
             Case "RIGHT" : Return New Item("(CASE WHEN (" & A1 & ") >= LENGTH(" & A0 & ") THEN " & A0 & " ELSE SUBSTR(" & A0 & ", -(" & A1 & ")) END)", True, True)
             Case "GETDATE" : Return New Item("datetime('now','localtime')", True)
-            Case "SCOPE_IDENTITY" : Return New Item(Bind(Ex.LastIdentity), True)
-            Case "YEAR" : Return New Item("CAST(strftime('%Y', " & A0 & ") AS INTEGER)", True)
-            Case "MONTH" : Return New Item("CAST(strftime('%m', " & A0 & ") AS INTEGER)", True)
-            Case "DAY" : Return New Item("CAST(strftime('%d', " & A0 & ") AS INTEGER)", True)
             Case "FE_VALIDARFC" : Return New Item("FE_ValidaRFC(" & A0 & ")", True)
-            Case "CONVERT"
-                Dim style = If(ranges.Count > 2, Sql(t, ranges(2)(0), ranges(2)(1)), "")
-                Return CastTo(t, ranges(0)(0), ranges(0)(1), Sql(t, ranges(1)(0), ranges(1)(1)), style)
             Case "CAST"
                 Dim asAt = -1, d = 0
                 For k = a To b - 1
@@ -585,17 +524,14 @@ Public Class Translator
                     If d = 0 AndAlso t(k).U = "AS" Then asAt = k
                 Next
                 If asAt < 0 Then Throw New TsqlError(102, "Incorrect syntax near 'CAST'.")
-                Return CastTo(t, asAt + 1, b, Sql(t, a, asAt), "")
+                Return CastTo(t, asAt + 1, b, Sql(t, a, asAt))
             Case Else
                 Return New Item(name & "(" & String.Join(", ", args) & ")", True, StrFuncs.Contains(u))
         End Select
     End Function
 
-    Private Shared ReadOnly Styles As New Dictionary(Of String, String) From {{"101", "%m/%d/%Y"}, {"103", "%d/%m/%Y"},
-        {"108", "%H:%M:%S"}, {"112", "%Y%m%d"}, {"120", "%Y-%m-%d %H:%M:%S"}, {"23", "%Y-%m-%d"}}
-
-    ''' <summary>CAST/CONVERT to the T-SQL type written in tokens [a, b) (CONVERT's date styles 101, 103, 108, 112, 120, 23).</summary>
-    Private Function CastTo(t As List(Of Tok), a As Integer, b As Integer, e As String, style As String) As Item
+    ''' <summary>CAST to the T-SQL type written in tokens [a, b).</summary>
+    Private Function CastTo(t As List(Of Tok), a As Integer, b As Integer, e As String) As Item
         Dim size = If(a + 2 < b AndAlso t(a + 1).K = TK.LP AndAlso t(a + 2).K = TK.Num, t(a + 2).T, Nothing)
         Select Case t(a).U
             Case "INT", "INTEGER", "BIGINT", "SMALLINT", "TINYINT", "BIT"
@@ -605,8 +541,7 @@ Public Class Translator
             Case "DATETIME", "SMALLDATETIME", "DATE"
                 Return New Item("datetime(" & e & ")", True)
             Case "VARCHAR", "NVARCHAR", "CHAR", "NCHAR"
-                Dim fmt As String = Nothing
-                Dim s = If(Styles.TryGetValue(style.Trim(), fmt), "strftime('" & fmt & "', " & e & ")", "CAST(" & e & " AS TEXT)")
+                Dim s = "CAST(" & e & " AS TEXT)"
                 If size IsNot Nothing Then s = "SUBSTR(" & s & ", 1, " & size & ")"
                 Return New Item(s, True, True)
             Case Else
