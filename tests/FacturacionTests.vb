@@ -164,7 +164,32 @@ Public Class FacturacionTests
         Assert.Contains("Resultado=0", N.Url.Query)
         Assert.True(CBool(Sitio.Ejecutar("SELECT Cancelada FROM TNotasCredito WHERE NumNotaCredito = 910")))
         Assert.Equal(116D, Math.Round(CDec(Sitio.Ejecutar("SELECT Adeudo FROM TFacturas WHERE NumFactura = 3 AND NumSerie = 62")), 2))
+        Assert.Equal(0D, Math.Round(CDec(Sitio.Ejecutar("SELECT MontoPagado FROM TFacturas WHERE NumFactura = 3 AND NumSerie = 62")), 2))
         Assert.Equal(0D, Math.Round(CDec(Sitio.Ejecutar("SELECT MontoGeneradoNC FROM TFacturas WHERE NumFactura = 3 AND NumSerie = 62")), 2))
+    End Sub
+
+    <Fact>
+    Public Sub NotaCreditoSinAplicarSeCancelaUnaSolaVezSinTocarLoPagado()
+        SerieNCT()
+        Dim NumEmpresa As Integer = Empresa("CLIENTE SIN APLICAR SA", "NCS010101AB1", 1)
+        Factura(4, 10, NumEmpresa, 2, MontoPagado:=50, MontoGeneradoNC:=20)
+        NotaCredito(920, 4, NumEmpresa, False)
+        Dim N As Navegador = Entrar()
+        N.Abrir("nota_credito.aspx")
+        N.Enviar(Campos("txtNumNotaCreditoECancelar", "920"), "btnBuscarNotaCredito")
+        ' La misma nota abierta en otra ventana.
+        Dim OtraVentana As String = N.Html
+        N.Enviar(Campos(), "btnCancelarNotaCredito")
+
+        Assert.Contains("Resultado=0", N.Url.Query)
+        Assert.Equal(50D, Math.Round(CDec(Sitio.Ejecutar("SELECT MontoPagado FROM TFacturas WHERE NumFactura = 4 AND NumSerie = 62")), 2))
+        Assert.Equal(0D, Math.Round(CDec(Sitio.Ejecutar("SELECT MontoGeneradoNC FROM TFacturas WHERE NumFactura = 4 AND NumSerie = 62")), 2))
+
+        ' Cancelarla otra vez se niega sin volver a restarla.
+        N.Html = OtraVentana
+        N.Enviar(Campos(), "btnCancelarNotaCredito")
+        Assert.Contains("LA NOTA DE CREDITO YA ESTA CANCELADA", N.Html)
+        Assert.Equal(0D, Math.Round(CDec(Sitio.Ejecutar("SELECT MontoGeneradoNC FROM TFacturas WHERE NumFactura = 4 AND NumSerie = 62")), 2))
     End Sub
 
     <Fact>

@@ -256,10 +256,45 @@ Partial Public Class factFacturas
     End Function
 
     ''' <summary>
-    ''' Pide al servicio de facturación electrónica cancelar la nota de crédito; el servicio la marca
-    ''' cancelada y quita lo que había sumado a sus facturas. Devuelve la solicitud, 0 si no se pudo.
+    ''' Cancela la nota de crédito: la marca cancelada, la resta de lo generado en notas de crédito de
+    ''' la factura padre y, si estaba aplicada, la quita de lo pagado de la factura aplicada; luego
+    ''' pide la cancelación al servicio de facturación electrónica. Devuelve la solicitud, 0 si no se
+    ''' pudo. Lanza una excepción con el motivo si no se puede cancelar.
     ''' </summary>
     Function CancelarNotaCredito(ByVal NumNotaCredito As Integer, ByVal NumSerieNC As Integer, ByVal NumUsuario As Integer) As Integer
+        DataAdapter("SELECT Monto, NumFacturaPadre, NumSeriePadre, NumFacturaAplicada, NumSerieAplicada, Aplicada, Cancelada, NumNotaCreditoE " &
+                    "FROM TNotasCredito WHERE NumNotaCredito = @NumNotaCredito AND NumSerieNC = @NumSerieNC")
+        With objDA.SelectCommand.Parameters
+            .Add("@NumNotaCredito", SqlDbType.Int).Value = NumNotaCredito
+            .Add("@NumSerieNC", SqlDbType.Int).Value = NumSerieNC
+        End With
+        If Not Llenar("Ocurrió un error al consultar la Nota de Crédito.") OrElse Data.Rows.Count = 0 Then
+            Throw New Exception("NOTA DE CREDITO NO ENCONTRADA")
+        End If
+        Dim NotaCredito As DataRow = Data.Rows(0)
+        If ToEntero(NotaCredito.Item("NumNotaCreditoE")) = 0 Then Throw New Exception("LA NOTA DE CREDITO NO ES ELECTRONICA")
+        If CBool(NotaCredito.Item("Cancelada")) Then Throw New Exception("LA NOTA DE CREDITO YA ESTA CANCELADA")
+        Dim Monto As Decimal = ToDouble(NotaCredito.Item("Monto"))
+
+        DataCommand("UPDATE TNotasCredito SET Cancelada = 1 WHERE NumNotaCredito = @NumNotaCredito AND NumSerieNC = @NumSerieNC")
+        With objCmd.Parameters
+            .Add("@NumNotaCredito", SqlDbType.Int).Value = NumNotaCredito
+            .Add("@NumSerieNC", SqlDbType.Int).Value = NumSerieNC
+        End With
+        If Not Ejecutar("Ocurrió un error al cancelar la Nota de Crédito.") Then Return 0
+
+        DataCommand("UPDATE TFacturas SET MontoGeneradoNC = MontoGeneradoNC - @Monto WHERE NumFactura = @NumFactura AND NumSerie = @NumSerie")
+        With objCmd.Parameters
+            .Add("@Monto", SqlDbType.Money).Value = Monto
+            .Add("@NumFactura", SqlDbType.Int).Value = ToEntero(NotaCredito.Item("NumFacturaPadre"))
+            .Add("@NumSerie", SqlDbType.Int).Value = ToEntero(NotaCredito.Item("NumSeriePadre"))
+        End With
+        If Not Ejecutar("Ocurrió un error al actualizar la Factura de la Nota de Crédito.") Then Return 0
+
+        If CBool(NotaCredito.Item("Aplicada")) Then
+            If Not AbonarFactura(ToEntero(NotaCredito.Item("NumFacturaAplicada")), ToEntero(NotaCredito.Item("NumSerieAplicada")), -Monto) Then Return 0
+        End If
+
         Return SolicitarFacturaElectronica(SolicitudCancelacionNotaCredito, NumNotaCredito, NumSerieNC, 0)
     End Function
 

@@ -861,7 +861,13 @@ Public Class nota_credito
         Dim Res As String
         Dim ID As Integer
         Dim objFacturas As New factFacturas(EstacionActual.BaseDatosActual, EstacionActual.ServidorSQL)
-        ID = objFacturas.CancelarNotaCredito(CInt(lblNumNotaCredito.Text), CInt(lblNumSerieNC.Text), UsuarioActual.NumUsuario)
+        Try
+            ID = objFacturas.CancelarNotaCredito(CInt(lblNumNotaCredito.Text), CInt(lblNumSerieNC.Text), UsuarioActual.NumUsuario)
+        Catch ex As Exception
+            lblMensajeCancelarNotaCredito.Text = ex.Message
+            objFacturas.Dispose()
+            Return
+        End Try
         Res = objFacturas.EsperarRespuesta(ID, Date.Now)
         objFacturas.Dispose()
 

@@ -144,25 +144,11 @@ Module Facturacion
         Return "00" & Nombre
     End Function
 
-    ' Cancels the credit note: marks it cancelled, takes its amount back from what it added to its
-    ' invoices, and writes its PDF again marked CANCELADA.
+    ' Stamps the cancellation of the credit note, which factFacturas has already checked, marked
+    ' cancelled and taken back from its invoices: writes its PDF again marked CANCELADA.
     Function CancelarNotaCredito(ByVal Conn As SqlConnection, ByVal NumNotaCredito As Integer, ByVal NumSerieNC As Integer) As String
-        Dim T As DataTable = NotaCredito(Conn, NumNotaCredito, NumSerieNC)
-        If T.Rows.Count = 0 Then Return "12NOTA DE CREDITO NO ENCONTRADA"
-        Dim NC As DataRow = T.Rows(0)
-        If CInt(NC("NumNotaCreditoE")) = 0 Then Return "13LA NOTA DE CREDITO NO ES ELECTRONICA"
-        If CBool(NC("Cancelada")) Then Return "14LA NOTA DE CREDITO YA ESTA CANCELADA"
+        Dim NC As DataRow = NotaCredito(Conn, NumNotaCredito, NumSerieNC).Rows(0)
         Dim Monto As Decimal = CDec(NC("Monto"))
-
-        Ejecuta(Conn, "UPDATE TNotasCredito SET Cancelada = 1 WHERE NumNotaCredito = @NumNotaCredito AND NumSerieNC = @NumSerieNC",
-                "@NumNotaCredito", NumNotaCredito, "@NumSerieNC", NumSerieNC)
-        Ejecuta(Conn, "UPDATE TFacturas SET MontoGeneradoNC = MontoGeneradoNC - @Monto WHERE NumFactura = @NumFactura AND NumSerie = @NumSerie",
-                "@Monto", Monto, "@NumFactura", CInt(NC("NumFacturaPadre")), "@NumSerie", CInt(NC("NumSeriePadre")))
-        If CBool(NC("Aplicada")) Then
-            Ejecuta(Conn, "UPDATE TFacturas SET MontoPagado = MontoPagado - @Monto, Adeudo = Adeudo + @Monto WHERE NumFactura = @NumFactura AND NumSerie = @NumSerie",
-                    "@Monto", Monto, "@NumFactura", CInt(NC("NumFacturaAplicada")), "@NumSerie", CInt(NC("NumSerieAplicada")))
-        End If
-
         Dim Nombre As String = NC("NombreArchivo").ToString().Trim()
         Dim Lineas As DataTable = Consulta(Conn, "SELECT Volumen, Descripcion, Precio, Monto, IEPS, TotalIEPS, TotalIVA FROM TArticulosNotaCredito " &
                                                  "WHERE NumNotaCredito = @NumNotaCredito AND NumSerieNC = @NumSerieNC ORDER BY Renglon",
