@@ -10,7 +10,6 @@ Imports System.Text
 Public Module Ddl
     Sub Create(ex As Executor, t As List(Of Tok))
         Dim k = 1
-        If t(k).U = "OR" Then k += 2 ' CREATE OR ALTER
         Select Case t(k).U
             Case "TABLE" : CreateTable(ex, t, k + 1)
             Case "FUNCTION", "PROCEDURE", "PROC", "TRIGGER"

@@ -30,11 +30,7 @@ Public Class Executor
     Shared Function IsRoutineBatch(sql As String) As Boolean
         Dim t = Lexer.Tokenize(sql)
         For k = 0 To t.Count - 2
-            If t(k).U = "CREATE" OrElse t(k).U = "ALTER" Then
-                Dim n = t(k + 1).U
-                If n = "OR" AndAlso k + 3 < t.Count Then n = t(k + 3).U
-                Return {"FUNCTION", "PROCEDURE", "PROC", "TRIGGER"}.Contains(n)
-            End If
+            If t(k).U = "CREATE" Then Return {"FUNCTION", "PROCEDURE", "PROC", "TRIGGER"}.Contains(t(k + 1).U)
         Next
         Return False
     End Function
@@ -67,13 +63,11 @@ Public Class Executor
     Private Sub RunSimple(t As List(Of Tok))
         Dim head = t(0).U
         Select Case head
-            Case "SELECT", "WITH" : RunSelect(t)
+            Case "SELECT" : RunSelect(t)
             Case "INSERT", "UPDATE", "DELETE" : RunDml(t)
             Case "DECLARE" : RunDeclare(t)
             Case "SET" : RunSet(t)
             Case "CREATE" : Ddl.Create(Me, t)
-            Case "EXEC", "EXECUTE"
-                Throw New TsqlError(2812, "Could not find stored procedure '" & If(t.Count > 1, t(1).T, "") & "'.")
             Case Else
                 Throw New TsqlError(156, "Incorrect syntax near the keyword '" & t(0).T & "'.")
         End Select
@@ -219,27 +213,16 @@ Public Class Executor
         If t(1).K = TK.Var Then
             Dim name = t(1).T.Substring(1)
             If Not Vars.ContainsKey(name) Then Throw New TsqlError(137, "Must declare the scalar variable """ & t(1).T & """.")
-            Dim op = t(2).T
-            Dim expr As New List(Of Tok)
-            If op.Length = 2 Then
-                expr.Add(t(1))
-                expr.Add(New Tok(TK.Op, op.Substring(0, 1)))
-                expr.Add(New Tok(TK.LP, "("))
-                expr.AddRange(t.GetRange(3, t.Count - 3))
-                expr.Add(New Tok(TK.RP, ")"))
-            Else
-                expr.AddRange(t.GetRange(3, t.Count - 3))
-            End If
             Dim tr As New Translator(Me)
-            Assign(name, Scalar("SELECT " & tr.Sql(expr, 0, expr.Count), tr))
+            Assign(name, Scalar("SELECT " & tr.Sql(t, 3, t.Count), tr))
             Return
         End If
         Dim opt = t(1).U
         Dim arg = If(t.Count > 2, t(2).U, "")
         Select Case opt
             Case "DATEFORMAT" : DateDmy = (arg = "DMY" OrElse arg = "DYM")
+            Case Else : Throw New TsqlError(156, "SET " & t(1).T & " is not supported by the stand-in.")
         End Select
-        ' IDENTITY_INSERT (SQLite takes explicit identity values anyway), ANSI_*, XACT_ABORT ...: nothing to do
     End Sub
 
     Private Sub Assign(name As String, value As Object)

@@ -3,7 +3,7 @@
 ' speaks the part of TDS 7.4 that System.Data.SqlClient uses: PRELOGIN (answered with encryption
 ' not supported), LOGIN7 (Initial Catalog chooses the catalog; any user/password is accepted),
 ' LOGINACK + ENVCHANGE (database, packet size, collation), SQL batches, RPC sp_executesql with typed
-' parameters, attention; and the replies:
+' parameters; and the replies:
 ' COLMETADATA, ROW, DONE / DONEINPROC / DONEPROC with row counts, RETURNSTATUS and ERROR tokens.
 ' Usage: mono sqlserver.exe <port> <dataFolder> <schemaFolder>
 Imports System.IO
@@ -153,10 +153,6 @@ Public Class Session
                     Case &H10 : Login(msg)
                     Case &H1 : SqlBatch(msg, status)
                     Case &H3 : Rpc(msg, status)
-                    Case &H6 ' attention: nothing runs asynchronously, acknowledge it
-                        Dim o As New TdsOut()
-                        WriteDone(o, &HFD, &H20, 0)
-                        Send(&H4, o.ToArray())
                     Case Else
                         Console.Error.WriteLine("sqlserver: unsupported TDS packet type " & type)
                         Exit While

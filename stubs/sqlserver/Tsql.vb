@@ -5,9 +5,8 @@
 ' the project's SQL uses:
 '   statements: SELECT (incl. SELECT @x = expr [FROM ...]), INSERT [INTO] ... VALUES (...), (...) /
 '     INSERT ... SELECT, UPDATE ... SET ... WHERE, DELETE [FROM], DECLARE @x type [= expr],
-'     SET @x = expr (and +=, -=), SET DATEFORMAT dmy|mdy, SET IDENTITY_INSERT and other SET options
-'     (ignored), CREATE TABLE (Ddl.vb); CREATE FUNCTION/PROCEDURE/TRIGGER batches are skipped
-'     (FE_ValidaRFC is built in).
+'     SET @x = expr, SET DATEFORMAT dmy|mdy, CREATE TABLE (Ddl.vb); CREATE FUNCTION/PROCEDURE/TRIGGER
+'     batches are skipped (FE_ValidaRFC is built in).
 '   expressions: [brackets] and dbo. prefixes, N'...' literals, TOP n / TOP (n) (also in subqueries) to
 '     LIMIT, + on strings to || (a string literal, a char column, a char variable or parameter, a string
 '     function), @variables and sp_executesql parameters (bound as SQLite parameters; a '@x' inside a
@@ -18,7 +17,6 @@
 Imports System.Globalization
 Imports System.Text
 Imports System.Text.RegularExpressions
-Imports System.Threading
 Imports Mono.Data.Sqlite
 
 Public Enum TK
@@ -125,7 +123,7 @@ Public Module Lexer
                 r.Add(New Tok(TK.Semi, ";")) : i += 1
             Else
                 Dim two = If(i + 1 < n, s.Substring(i, 2), "")
-                If {"<=", ">=", "<>", "!=", "!<", "!>", "||", "+=", "-=", "*=", "/="}.Contains(two) Then
+                If {"<=", ">=", "<>", "||"}.Contains(two) Then
                     r.Add(New Tok(TK.Op, two)) : i += 2
                 Else
                     r.Add(New Tok(TK.Op, c.ToString())) : i += 1
@@ -141,8 +139,7 @@ Public Module Lexer
 End Module
 
 Public Module Parser
-    Private ReadOnly StartKw As New HashSet(Of String) From {"SELECT", "INSERT", "UPDATE", "DELETE", "DECLARE", "SET",
-        "EXEC", "EXECUTE", "CREATE", "ALTER", "TRUNCATE", "WHILE"}
+    Private ReadOnly StartKw As New HashSet(Of String) From {"SELECT", "INSERT", "UPDATE", "DELETE", "DECLARE", "SET", "CREATE"}
 
     ''' <summary>The statements of a batch, each as its tokens.</summary>
     Function ParseBatch(t As List(Of Tok)) As List(Of List(Of Tok))
@@ -213,7 +210,7 @@ Public Class Translator
     Private Shared ReadOnly NotOperand As New HashSet(Of String) From {"SELECT", "FROM", "WHERE", "AND", "OR", "NOT", "IN", "IS", "LIKE",
         "ON", "JOIN", "INNER", "LEFT", "RIGHT", "OUTER", "FULL", "CROSS", "AS", "BY", "ORDER", "GROUP", "HAVING", "CASE", "WHEN", "THEN",
         "ELSE", "INTO", "VALUES", "SET", "UPDATE", "INSERT", "DELETE", "DISTINCT", "TOP", "UNION", "ALL", "EXISTS", "BETWEEN", "ASC",
-        "DESC", "LIMIT", "COLLATE", "ESCAPE", "WITH", "DEFAULT", "PRIMARY", "KEY", "REFERENCES", "TABLE"}
+        "DESC", "LIMIT", "COLLATE", "ESCAPE", "DEFAULT", "PRIMARY", "KEY", "REFERENCES", "TABLE"}
     Private Shared ReadOnly StrFuncs As New HashSet(Of String) From {"LTRIM", "RTRIM", "UPPER", "LOWER", "REPLACE"}
     Private Shared ReadOnly DmyRx As New Regex("^\s*(\d{1,2})[/.-](\d{1,2})[/.-](\d{4})(?:\s+(\d{1,2}):(\d{2})(?::(\d{2})(?:\.(\d{1,3}))?)?)?\s*$")
 
@@ -373,7 +370,6 @@ Public Class Translator
                                 limit = If(t(i).K = TK.Var, VarParam(t(i).T).Text, t(i).T)
                                 i += 1
                             End If
-                            If i < b AndAlso t(i).U = "PERCENT" Then i += 1 : limit = Nothing
                         End If
                         Continue While
                     End If
@@ -381,11 +377,6 @@ Public Class Translator
                         Dim c = Match(t, i + 1)
                         items.Add(Func(u, k.T, t, i + 2, c))
                         i = c + 1
-                        Continue While
-                    End If
-                    If k.K = TK.Word AndAlso (u = "GETDATE" OrElse u = "CURRENT_TIMESTAMP") Then
-                        items.Add(New Item("datetime('now','localtime')", True))
-                        i += 1
                         Continue While
                     End If
                     ' (qualified) name
@@ -413,7 +404,6 @@ Public Class Translator
                 Case TK.GVar
                     Select Case k.U
                         Case "@@IDENTITY" : items.Add(New Item(Bind(Ex.LastIdentity), True))
-                        Case "@@ERROR" : items.Add(New Item("0", True))
                         Case Else : Throw New TsqlError(137, "Global variable " & k.T & " is not supported by the stand-in.")
                     End Select
                     i += 1
@@ -433,12 +423,6 @@ Public Class Translator
                 Case TK.Op
                     If k.T = "+" Then
                         items.Add(New Item("+") With {.IsPlus = True})
-                    ElseIf k.T = "!=" Then
-                        items.Add(New Item("<>"))
-                    ElseIf k.T = "!<" Then
-                        items.Add(New Item(">="))
-                    ElseIf k.T = "!>" Then
-                        items.Add(New Item("<="))
                     Else
                         items.Add(New Item(k.T, k.T = "*" AndAlso (i + 1 >= b OrElse t(i + 1).K = TK.Comma OrElse t(i + 1).K = TK.RP OrElse t(i + 1).U = "FROM")))
                     End If
