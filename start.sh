@@ -87,6 +87,10 @@ http {
             fastcgi_param SCRIPT_FILENAME $WEB\$fastcgi_script_name;
             fastcgi_pass 127.0.0.1:$FCGI_PORT;
         }
+        # The invoice PDFs (DirectorioPDF), which web/factura.htm shows.
+        location /FE-PDF/ { alias $RUN/fe/pdf/; }
+        # The message window of privivan, another application of the station (stand-in).
+        location = /privivan/comunes/mensajes.asp { default_type text/html; alias $ROOT/stubs/privivan/mensajes.htm; }
     }
 }
 CONF

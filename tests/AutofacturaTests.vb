@@ -107,6 +107,20 @@ Public Class AutofacturaTests
     End Sub
 
     <Fact>
+    Public Sub FacturaTicketDevuelveLosArchivosTalCualConEñeEnElNombre()
+        Empresa("PEÑA NUÑEZ LUIS", "PENL010101AA1")
+        Ticket(8601, 5050, "1", 10, 22.5D)
+
+        Dim Respuesta As String = Soap("PENL010101AA1", 8601, 5050)
+
+        Dim Nombre As String = CStr(Sitio.Ejecutar("SELECT F.NombreArchivo FROM TFacturas F INNER JOIN TMovimientos M ON M.NumFactura = F.NumFactura AND M.NumSerie = F.NumSerie WHERE M.NumMov = 8601"))
+        For Each Campo In {({"PDF", "pdf"}), ({"XML", "xml"}), ({"PDFstring", "pdf"}), ({"XMLstring", "xml"})}
+            Dim Archivo As String = IO.Path.Combine(Sitio.Carpeta, "fe", Campo(1), Now.ToString("yyyyMM"), Nombre & "." & Campo(1))
+            Assert.Equal(IO.File.ReadAllBytes(Archivo), Convert.FromBase64String(Elemento(Respuesta, Campo(0))))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub LaPaginaEligeEntreVariasEmpresasYRechazaLosTicketsQueNoProceden()
         Empresa("AUTOFACTURA VARIAS A SA", "VAR010101AA1")
         Empresa("AUTOFACTURA VARIAS B SA", "VAR010101AA1")

@@ -89,7 +89,7 @@ Public Class FacturacionTests
         N.Enviar(Campos("txtRFC", "FEU010101AB1"), "btnValidarRFC")
         Assert.Contains("CLIENTE UNICO SA", N.Html)
         Assert.Contains("IVA 16%", N.Html)
-        N.Enviar(Campos(Control(N, "ChkAgregar", 0), "on"), "btnAplicarImpuestos")
+        N.Enviar(Campos(Control(N, "ChkAgregar", 0), "on", Control(N, "ChkAgregar", 1), "on"), "btnAplicarImpuestos")
         For Each Renglon In {({"1", "10"}), ({"ACE", "2"})}
             N.Enviar(Campos("txtDescripcion", Renglon(0)), Evento:=Control(N, "txtDescripcion"))
             N.Enviar(Campos("txtCantidad", Renglon(1)), "BtnAgrega")
@@ -97,9 +97,11 @@ Public Class FacturacionTests
         Assert.Contains("$258.62", N.Html)
         N.Enviar(Campos(Control(N, "ChkEliminar", 1), "on"), "btnEliminar")
         Assert.DoesNotContain("$258.62", N.Html)
-        ' 10 de MAGNA a 22.50 con IVA (IEPS 0.40 dentro): base 190.52, IVA 30.48, total 225.
+        ' 10 de MAGNA a 22.50 con IVA (IEPS 0.40 dentro): base 190.52, IVA 30.48, 225 con IVA; menos la
+        ' retención del 4% (7.62), total 217.38.
         Assert.Contains("$30.48", N.Html)
         Assert.Contains("$225.00", N.Html)
+        Assert.Contains("$217.38", N.Html)
 
         N.Enviar(Campos("ddFormaPago", "3"), "btnRealizarFactura")
         Const Nombre As String = "SPA010101AB1_SFE_00000005_FEU010101AB1"
@@ -108,7 +110,28 @@ Public Class FacturacionTests
         Assert.StartsWith("%PDF", File.ReadAllText(Archivo("pdf", Nombre & ".pdf")))
         Assert.Contains("Folio=""5""", File.ReadAllText(Archivo("xml", Nombre & ".xml")))
         Assert.Equal(6, CInt(Sitio.Ejecutar("SELECT NumFacturaSerie FROM TSeries WHERE NumSerie = 61")))
-        Assert.Equal(225D, Math.Round(CDec(Sitio.Ejecutar("SELECT Adeudo FROM TFacturas WHERE NumSerie = 61 AND NumFacturaE = 5 AND TipoFactura = 2")), 2))
+        Assert.Equal(217.38D, Math.Round(CDec(Sitio.Ejecutar("SELECT Adeudo FROM TFacturas WHERE NumSerie = 61 AND NumFacturaE = 5 AND TipoFactura = 2")), 2))
+
+        ' El XML cuadra: ValorUnitario × Cantidad = Importe, SubTotal la suma de los importes (con el IEPS),
+        ' y SubTotal + IVA - retención = Total.
+        Dim Documento As New Xml.XmlDocument()
+        Documento.Load(Archivo("xml", Nombre & ".xml"))
+        Dim Valor = Function(Nodo As Xml.XmlNode, Atributo As String) Decimal.Parse(Nodo.Attributes(Atributo).Value, Globalization.CultureInfo.InvariantCulture)
+        Dim Conceptos = Documento.SelectNodes("//*[local-name()='Concepto']").Cast(Of Xml.XmlNode)().ToList()
+        Dim Impuestos As Xml.XmlNode = Documento.SelectSingleNode("//*[local-name()='Impuestos']")
+        For Each Concepto In Conceptos
+            Assert.Equal(Valor(Concepto, "Importe"), Math.Round(Valor(Concepto, "ValorUnitario") * Valor(Concepto, "Cantidad"), 2))
+        Next
+        Assert.Equal(Conceptos.Sum(Function(c) Valor(c, "Importe")), Valor(Documento.DocumentElement, "SubTotal"))
+        Assert.Equal({194.52D, 30.48D, 7.62D, 217.38D}, {Valor(Documento.DocumentElement, "SubTotal"), Valor(Impuestos, "TotalImpuestosTrasladados"),
+                                                       Valor(Impuestos, "TotalImpuestosRetenidos"), Valor(Documento.DocumentElement, "Total")})
+
+        ' La ventana que abre la página muestra el PDF.
+        N.Abrir(Regex.Match(N.Html, "window.open\('([^']*)'").Groups(1).Value)
+        Assert.Equal(200, N.Estado)
+        Assert.Contains("/FE-PDF/", N.Html)
+        N.Abrir("/FE-PDF/" & Now.ToString("yyyyMM") & "/" & Nombre & ".pdf")
+        Assert.Equal("%PDF", Text.Encoding.ASCII.GetString(N.Bytes, 0, 4))
     End Sub
 
     <Fact>

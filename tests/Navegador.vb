@@ -16,6 +16,7 @@ Public Class Navegador
     Public Property Url As Uri
     Public Property Bytes As Byte()
     Public Property ContentDisposition As String = ""
+    Public Property Estado As Integer
 
     Public Function Abrir(ByVal Ruta As String) As String
         Return Pedir(New Uri(New Uri(Sitio.Base), Ruta), Nothing)
@@ -126,6 +127,7 @@ Public Class Navegador
                 Bytes = Memoria.ToArray()
             End Using
             Url = Respuesta.ResponseUri
+            Estado = CInt(Respuesta.StatusCode)
             ContentDisposition = If(Respuesta.Headers("Content-Disposition"), "")
         End Using
         ' Una descarga deja la página donde estaba, como en el navegador.

@@ -109,9 +109,7 @@ Public Class WS_Facturacion
         Dim mBytes() As Byte = Nothing
         Path = Path.Replace("\"c, System.IO.Path.DirectorySeparatorChar)
         If System.IO.File.Exists(Path) Then
-            Dim mStreamReader As New System.IO.StreamReader(Path, System.Text.Encoding.Default)
-            mBytes = mStreamReader.CurrentEncoding.GetBytes(mStreamReader.ReadToEnd)
-            mStreamReader.Close()
+            mBytes = System.IO.File.ReadAllBytes(Path)
         End If
         Return mBytes
     End Function
@@ -120,9 +118,7 @@ Public Class WS_Facturacion
         Dim mBytes() As Byte = Nothing
         Path = Path.Replace("\"c, System.IO.Path.DirectorySeparatorChar)
         If System.IO.File.Exists(Path) Then
-            Dim mStreamReader As New System.IO.StreamReader(Path, System.Text.Encoding.Default)
-            mBytes = mStreamReader.CurrentEncoding.GetBytes(mStreamReader.ReadToEnd)
-            mStreamReader.Close()
+            mBytes = System.IO.File.ReadAllBytes(Path)
         End If
         Return Convert.ToBase64String(mBytes)
     End Function

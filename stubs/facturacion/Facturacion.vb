@@ -97,7 +97,10 @@ Module Facturacion
         Dim Lineas As DataTable = Consulta(Conn, "SELECT Volumen, Descripcion, Precio, Monto, IEPS, TotalIEPS, TotalIVA FROM TArticulosFactura " &
                                                  "WHERE NumFactura = @NumFactura AND NumSerie = @NumSerie ORDER BY Renglon",
                                            "@NumFactura", NumFactura, "@NumSerie", NumSerie)
-        EscribirDocumento(Conn, "I", "FACTURA", SerieE, NumFacturaE, Fecha, Fac, Lineas, CDec(Fac("Monto")), CDec(Fac("IVA")), Nombre, "")
+        Dim Impuestos As DataTable = Consulta(Conn, "SELECT TipoImpuesto, TipoAplicacionImpuesto, Tasa, Importe FROM TImpuestosFactura " &
+                                                    "WHERE NumFactura = @NumFactura AND NumSerie = @NumSerie ORDER BY Renglon",
+                                              "@NumFactura", NumFactura, "@NumSerie", NumSerie)
+        EscribirDocumento(Conn, "I", "FACTURA", SerieE, NumFacturaE, Fecha, Fac, Lineas, CDec(Fac("Monto")), CDec(Fac("IVA")), Nombre, "", Impuestos)
 
         Ejecuta(Conn, "UPDATE TFacturas SET SerieE = @SerieE, NumFacturaE = @NumFacturaE, NombreArchivo = @NombreArchivo, ErrorFacturaElectronica = '' " &
                       "WHERE NumFactura = @NumFactura AND NumSerie = @NumSerie",
@@ -190,15 +193,26 @@ Module Facturacion
         Return Ruta
     End Function
 
+    ' The XML adds up: each Importe is the line's Monto without its IVA (and without its IEPS where the
+    ' document has an IEPS tax line), ValorUnitario is Importe / Cantidad, SubTotal the sum of the Importes,
+    ' Total SubTotal + traslados - retenciones. The taxes are the document's own (TImpuestosFactura of a
+    ' special invoice: TipoImpuesto 3 IEPS, else IVA; TipoAplicacionImpuesto 1 traslado, else retencion),
+    ' or else the IVA of its lines.
     Sub EscribirDocumento(ByVal Conn As SqlConnection, ByVal TipoComprobante As String, ByVal Titulo As String, ByVal Serie As String, ByVal Folio As Integer, ByVal Fecha As Date,
-                          ByVal Doc As DataRow, ByVal Lineas As DataTable, ByVal Total As Decimal, ByVal TasaIVA As Decimal, ByVal Nombre As String, ByVal Nota As String)
+                          ByVal Doc As DataRow, ByVal Lineas As DataTable, ByVal Total As Decimal, ByVal TasaIVA As Decimal, ByVal Nombre As String, ByVal Nota As String,
+                          Optional ByVal Impuestos As DataTable = Nothing)
         Dim Est As DataRow = Estacion(Conn)
-        Dim TotalIVA As Decimal = 0
-        Dim TotalIEPS As Decimal = 0
-        For Each L As DataRow In Lineas.Rows
-            TotalIVA += CDec(L("TotalIVA"))
-            TotalIEPS += CDec(L("TotalIEPS"))
-        Next
+        If Impuestos Is Nothing OrElse Impuestos.Rows.Count = 0 Then
+            Impuestos = New DataTable
+            For Each Columna As String In {"TipoImpuesto", "TipoAplicacionImpuesto", "Tasa", "Importe"}
+                Impuestos.Columns.Add(Columna, GetType(Decimal))
+            Next
+            Impuestos.Rows.Add(1, 1, TasaIVA, Lineas.Rows.Cast(Of DataRow)().Sum(Function(L) Math.Round(CDec(L("TotalIVA")), 2)))
+        End If
+        Dim IEPSDesglosado As Boolean = Impuestos.Select("TipoImpuesto = 3").Length > 0
+        Dim Importes As Decimal() = Lineas.Rows.Cast(Of DataRow)().Select(Function(L) Math.Round(CDec(L("Monto")) - CDec(L("TotalIVA")) - If(IEPSDesglosado, CDec(L("TotalIEPS")), 0D), 2)).ToArray()
+        Dim Trasladados As Decimal = Impuestos.Select("TipoAplicacionImpuesto = 1").Sum(Function(I) Math.Round(CDec(I("Importe")), 2))
+        Dim Retenidos As Decimal = Impuestos.Select("TipoAplicacionImpuesto <> 1").Sum(Function(I) Math.Round(CDec(I("Importe")), 2))
         Dim Ajustes As New XmlWriterSettings With {.Indent = True, .Encoding = New UTF8Encoding(False)}
         Using X As XmlWriter = XmlWriter.Create(Path.Combine(Carpeta(Est("DirectorioXML").ToString(), Fecha), Nombre & ".xml"), Ajustes)
             Const Ns As String = "http://www.sat.gob.mx/cfd/3"
@@ -207,8 +221,8 @@ Module Facturacion
             X.WriteAttributeString("Serie", Serie)
             X.WriteAttributeString("Folio", Folio.ToString(Inv))
             X.WriteAttributeString("Fecha", Fecha.ToString("yyyy-MM-ddTHH:mm:ss", Inv))
-            X.WriteAttributeString("SubTotal", (Total - TotalIVA).ToString("0.00", Inv))
-            X.WriteAttributeString("Total", Total.ToString("0.00", Inv))
+            X.WriteAttributeString("SubTotal", Importes.Sum().ToString("0.00", Inv))
+            X.WriteAttributeString("Total", (Importes.Sum() + Trasladados - Retenidos).ToString("0.00", Inv))
             X.WriteAttributeString("Moneda", "MXN")
             X.WriteAttributeString("TipoDeComprobante", TipoComprobante)
             X.WriteStartElement("cfdi", "Emisor", Ns)
@@ -220,24 +234,34 @@ Module Facturacion
             X.WriteAttributeString("Nombre", Doc("RazonSocial").ToString().Trim())
             X.WriteEndElement()
             X.WriteStartElement("cfdi", "Conceptos", Ns)
-            For Each L As DataRow In Lineas.Rows
+            For i As Integer = 0 To Lineas.Rows.Count - 1
+                Dim L As DataRow = Lineas.Rows(i)
                 X.WriteStartElement("cfdi", "Concepto", Ns)
                 X.WriteAttributeString("Cantidad", CDec(L("Volumen")).ToString("0.####", Inv))
                 X.WriteAttributeString("Descripcion", L("Descripcion").ToString().Trim())
-                X.WriteAttributeString("ValorUnitario", CDec(L("Precio")).ToString("0.0000", Inv))
-                X.WriteAttributeString("Importe", (CDec(L("Monto")) - CDec(L("TotalIVA"))).ToString("0.00", Inv))
+                X.WriteAttributeString("ValorUnitario", If(CDec(L("Volumen")) = 0, 0D, Importes(i) / CDec(L("Volumen"))).ToString("0.######", Inv))
+                X.WriteAttributeString("Importe", Importes(i).ToString("0.00", Inv))
                 X.WriteEndElement()
             Next
             X.WriteEndElement()
             X.WriteStartElement("cfdi", "Impuestos", Ns)
-            X.WriteAttributeString("TotalImpuestosTrasladados", (TotalIVA + TotalIEPS).ToString("0.00", Inv))
-            X.WriteStartElement("cfdi", "Traslados", Ns)
-            X.WriteStartElement("cfdi", "Traslado", Ns)
-            X.WriteAttributeString("Impuesto", "002")
-            X.WriteAttributeString("TasaOCuota", (TasaIVA / 100).ToString("0.000000", Inv))
-            X.WriteAttributeString("Importe", TotalIVA.ToString("0.00", Inv))
-            X.WriteEndElement()
-            X.WriteEndElement()
+            If Retenidos > 0 Then X.WriteAttributeString("TotalImpuestosRetenidos", Retenidos.ToString("0.00", Inv))
+            X.WriteAttributeString("TotalImpuestosTrasladados", Trasladados.ToString("0.00", Inv))
+            For Each Grupo As String() In {({"Retenciones", "Retencion", "<> 1"}), ({"Traslados", "Traslado", "= 1"})}
+                Dim Filas As DataRow() = Impuestos.Select("TipoAplicacionImpuesto " & Grupo(2))
+                If Filas.Length = 0 Then Continue For
+                X.WriteStartElement("cfdi", Grupo(0), Ns)
+                For Each I As DataRow In Filas
+                    ' IEPS is a quota per unit; IVA a rate in percent.
+                    Dim IEPS As Boolean = CInt(I("TipoImpuesto")) = 3
+                    X.WriteStartElement("cfdi", Grupo(1), Ns)
+                    X.WriteAttributeString("Impuesto", If(IEPS, "003", "002"))
+                    X.WriteAttributeString("TasaOCuota", If(IEPS, CDec(I("Tasa")), CDec(I("Tasa")) / 100).ToString("0.000000", Inv))
+                    X.WriteAttributeString("Importe", Math.Round(CDec(I("Importe")), 2).ToString("0.00", Inv))
+                    X.WriteEndElement()
+                Next
+                X.WriteEndElement()
+            Next
             X.WriteEndElement()
             X.WriteEndElement()
         End Using
