@@ -190,13 +190,7 @@ Partial Public Class factFacturas
             Next
         End If
 
-        DataCommand("UPDATE TFacturas SET MontoGeneradoNC = MontoGeneradoNC + @Monto WHERE NumFactura = @NumFactura AND NumSerie = @NumSerie")
-        With objCmd.Parameters
-            .Add("@Monto", SqlDbType.Money).Value = NotaCredito.Monto
-            .Add("@NumFactura", SqlDbType.Int).Value = NotaCredito.NumFacturaPadre
-            .Add("@NumSerie", SqlDbType.Int).Value = NotaCredito.NumSeriePadre
-        End With
-        If Not Ejecutar("Ocurrió un error al actualizar la Factura de la Nota de Crédito.") Then Return 0
+        If Not GenerarNotaCredito(NotaCredito.NumFacturaPadre, NotaCredito.NumSeriePadre, NotaCredito.Monto) Then Return 0
 
         If NotaCredito.Aplicada Then
             If Not AbonarFactura(NotaCredito.NumFacturaAplicada, NotaCredito.NumSerieAplicada, NotaCredito.Monto) Then Return 0
@@ -244,6 +238,17 @@ Partial Public Class factFacturas
         End If
     End Sub
 
+    ' Suma Monto a lo generado en notas de crédito de la factura (negativo lo quita).
+    Private Function GenerarNotaCredito(ByVal NumFactura As Integer, ByVal NumSerie As Integer, ByVal Monto As Decimal) As Boolean
+        DataCommand("UPDATE TFacturas SET MontoGeneradoNC = MontoGeneradoNC + @Monto WHERE NumFactura = @NumFactura AND NumSerie = @NumSerie")
+        With objCmd.Parameters
+            .Add("@Monto", SqlDbType.Money).Value = Monto
+            .Add("@NumFactura", SqlDbType.Int).Value = NumFactura
+            .Add("@NumSerie", SqlDbType.Int).Value = NumSerie
+        End With
+        Return Ejecutar("Ocurrió un error al actualizar la Factura de la Nota de Crédito.")
+    End Function
+
     ' Abona Monto a lo pagado de la factura (negativo lo quita).
     Private Function AbonarFactura(ByVal NumFactura As Integer, ByVal NumSerie As Integer, ByVal Monto As Decimal) As Boolean
         DataCommand("UPDATE TFacturas SET MontoPagado = MontoPagado + @Monto, Adeudo = Adeudo - @Monto WHERE NumFactura = @NumFactura AND NumSerie = @NumSerie")
@@ -283,13 +288,7 @@ Partial Public Class factFacturas
         End With
         If Not Ejecutar("Ocurrió un error al cancelar la Nota de Crédito.") Then Return 0
 
-        DataCommand("UPDATE TFacturas SET MontoGeneradoNC = MontoGeneradoNC - @Monto WHERE NumFactura = @NumFactura AND NumSerie = @NumSerie")
-        With objCmd.Parameters
-            .Add("@Monto", SqlDbType.Money).Value = Monto
-            .Add("@NumFactura", SqlDbType.Int).Value = ToEntero(NotaCredito.Item("NumFacturaPadre"))
-            .Add("@NumSerie", SqlDbType.Int).Value = ToEntero(NotaCredito.Item("NumSeriePadre"))
-        End With
-        If Not Ejecutar("Ocurrió un error al actualizar la Factura de la Nota de Crédito.") Then Return 0
+        If Not GenerarNotaCredito(ToEntero(NotaCredito.Item("NumFacturaPadre")), ToEntero(NotaCredito.Item("NumSeriePadre")), -Monto) Then Return 0
 
         If CBool(NotaCredito.Item("Aplicada")) Then
             If Not AbonarFactura(ToEntero(NotaCredito.Item("NumFacturaAplicada")), ToEntero(NotaCredito.Item("NumSerieAplicada")), -Monto) Then Return 0
