@@ -66,6 +66,7 @@ Partial Class listar_empresas_mantenimiento_facturas
 
             ' Redirects only when the range holds at least one invoice.
             If ioFac.DtResultados.Rows.Count > 0 Then
+                ioFac.Dispose()
                 Response.Redirect(String.Format("/facturas/mantenimiento_facturas/listar_solo_facturas.aspx?FacturaInicial={0}&FacturaFinal={1}&NumSerie={2}", txtFacturaInicial.Text, txtFacturaFinal.Text, ddSerie.SelectedValue))
             Else
                 Alert("No se encontro ninguna factura", modVariables.TipoMensaje.Advertencia, "")
