@@ -132,8 +132,6 @@ Public Class _Default
             Next
         Catch ex As Exception
             lblMensaje.Text = ex.Message
-            ' A failed PDF search also skips the XML search.
-            Exit Sub
         End Try
 
         Try
@@ -219,12 +217,15 @@ Public Class _Default
         Dim objEmpresa As Empresa = Nothing
 
         Dim c As New factAcceso(ddSistema1.SelectedValue.Trim(), EstacionActual.ServidorSQL)
-        objEmpresa = Nothing
-        objEmpresa = c.ValidarEmpresa(RFC.Trim(), Contraseña.Trim(), RFCIgual)
-        ' Stored even when Nothing, so a failed login replaces any company left in the session.
-        Session("Empresa") = objEmpresa
-        ' Dispose runs before the redirect, because Response.Redirect ends the request.
-        c.Dispose()
+        Try
+            objEmpresa = Nothing
+            objEmpresa = c.ValidarEmpresa(RFC.Trim(), Contraseña.Trim(), RFCIgual)
+            ' Stored even when Nothing, so a failed login replaces any company left in the session.
+            Session("Empresa") = objEmpresa
+        Finally
+            ' Dispose runs before the redirect, because Response.Redirect ends the request.
+            c.Dispose()
+        End Try
 
 
         If Not objEmpresa Is Nothing Then
