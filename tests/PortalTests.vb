@@ -94,6 +94,13 @@ Public Class PortalTests
         Assert.Contains("Usuario y/o Contrase", N.Html)
         N.Enviar(Campos("txtRFC", RFC, "txtCodAccesoRemLogin", "nueva1"), "btnLogin")
         Assert.EndsWith("listado_facturas_empresa.aspx", N.Url.AbsolutePath)
+
+        ' Un código en blanco no se guarda; uno con espacios se guarda sin ellos, como lo compara la entrada.
+        N.Enviar(Campos(), Evento:=Enlace(N.Html, "btnCambiarContraseña"))
+        N.Enviar(Campos("txtContaseñaNueva", " ", "txtContraseñaConfirmar", " "), "btnCambiarContraseña")
+        Assert.Contains("NO PUEDE ESTAR VACIA", N.Html)
+        N.Enviar(Campos("txtContaseñaNueva", " nueva3", "txtContraseñaConfirmar", "nueva3"), "btnCambiarContraseña")
+        Assert.Equal("nueva3", CStr(Sitio.Ejecutar("SELECT CodAccesoRem FROM TEmpresas WHERE NumEmpresa = @p0", NumEmpresa)))
     End Sub
 
     <Fact>

@@ -15,11 +15,15 @@ Public Class cambiar_contraseña
 
     Protected Sub btnCambiarContraseña_Click(sender As Object, e As System.EventArgs) Handles btnCambiarContraseña.Click
         lblMensaje.Text = ""
-        ' The two entries are compared trimmed, but the untrimmed new text is what gets saved.
-        If txtContaseñaNueva.Text.Trim = txtContraseñaConfirmar.Text.Trim Then
+        ' The two entries are compared trimmed, and the trimmed text is saved, as login trims the
+        ' code it checks.
+        If txtContaseñaNueva.Text.Trim = "" Then
+            lblMensaje.Text = "LA CONTRASEÑA NO PUEDE ESTAR VACIA"
+        ElseIf txtContaseñaNueva.Text.Trim = txtContraseñaConfirmar.Text.Trim Then
             Dim obj As New factFacturas(Session("BDConsulta"), EstacionActual.ServidorSQL)
             Dim intResultado As Integer
-            intResultado = obj.CambiarContraseña(Session("NumEmpresa"), txtContaseñaNueva.Text)
+            intResultado = obj.CambiarContraseña(Session("NumEmpresa"), txtContaseñaNueva.Text.Trim)
+            obj.Dispose()
             obj = Nothing
             ' Only zero counts as success; any other result keeps the user on this page.
             If intResultado <> 0 Then
