@@ -135,6 +135,25 @@ Public Class FacturacionTests
     End Sub
 
     <Fact>
+    Public Sub FacturaEspecialNoAgregaUnRenglonSinCantidad()
+        Serie(63, "FZ", 1)
+        Empresa("CLIENTE CERO SA", "FEZ010101AB1", 1)
+        Dim N As Navegador = Entrar()
+        N.Abrir("mantenimiento_facturas/listar_solo_facturas.aspx?FacturaInicial=1&FacturaFinal=1&NumSerie=63")
+        N.Abrir("facturaespecial.aspx")
+        N.Enviar(Campos("txtRFC", "FEZ010101AB1"), "btnValidarRFC")
+        N.Enviar(Campos(Control(N, "ChkAgregar", 0), "on"), "btnAplicarImpuestos")
+        For Each Cantidad In {"", "10"}
+            N.Enviar(Campos("txtDescripcion", "1"), Evento:=Control(N, "txtDescripcion"))
+            N.Enviar(Campos("txtCantidad", Cantidad), "BtnAgrega")
+        Next
+        Assert.Contains("$225.00", N.Html)
+        N.Enviar(Campos("ddFormaPago", "3"), "btnRealizarFactura")
+        Assert.Contains("Resultado=0", N.Url.Query)
+        Assert.Equal(1, CInt(Sitio.Ejecutar("SELECT COUNT(*) FROM TArticulosFactura WHERE NumSerie = 63")))
+    End Sub
+
+    <Fact>
     Public Sub NotaCreditoPorPorcentajeAplicadaALaMismaFactura()
         SerieNCT()
         Dim NumEmpresa As Integer = Empresa("CLIENTE CREDITO SA", "NCU010101AB1", 1)

@@ -89,6 +89,7 @@ Partial Class facturaespecial
                 chkEnviarCorreo.Checked = chkEnviarCorreo.Visible
             End With
         End If
+        ofacEmpresas.Dispose()
         ' The payment and submit controls stay hidden until btnAplicarImpuestos_Click reveals
         ' them, which forces taxes to be chosen first.
         lblAccion.Text = "Seleccione los Impuestos para esta Factura"
@@ -180,7 +181,7 @@ Partial Class facturaespecial
             Me.Response.Redirect("/facturas/facturaespecial.aspx?NombreArchivoFacturaElectronica=" + NombreArchivoFacturaElectronica.Trim + ".pdf&Resultado=0")
         Else
             Dim Mensaje As String = Microsoft.VisualBasic.Right(Respuesta.Trim, Respuesta.Trim.Length - 2)
-            Me.Response.Redirect("/facturas/facturaespecial.aspx?Err=" + Mensaje.Trim + "&Resultado=1")
+            Me.Response.Redirect("/facturas/facturaespecial.aspx?Err=" + System.Web.HttpUtility.UrlEncode(Mensaje.Trim) + "&Resultado=1")
         End If
     End Sub
 
@@ -313,6 +314,8 @@ Partial Class facturaespecial
     End Function
 
     Private Sub DatosFactura_ItemCommand(ByVal source As Object, ByVal e As System.Web.UI.WebControls.DataGridCommandEventArgs) Handles DatosFactura.ItemCommand
+        ' A quantity or price that the input row's validators refuse adds no line.
+        If Not Page.IsValid Then Exit Sub
         AgregarProducto()
         CargarTotales()
     End Sub
@@ -544,6 +547,7 @@ Partial Class facturaespecial
         Dim oProducto As New factFacturas.factProducto
 
         oProducto = ofacFacturas.BuscarProducto(Codigo)
+        ofacFacturas.Dispose()
         If oProducto.ENCONTRADO = True Then
             DirectCast(DatosFactura.Items(DatosFactura.Items.Count - 1).FindControl("txtPrecioReal"), TextBox).Text = oProducto.Precio
             DirectCast(DatosFactura.Items(DatosFactura.Items.Count - 1).FindControl("txtIEPS"), TextBox).Text = oProducto.IEPS
@@ -557,11 +561,11 @@ Partial Class facturaespecial
             End If
 
             If txtIncluyeIVA.Text = "1" Then
-                ' This removes VAT from the price by dividing by the text "1." followed by the VAT
-                ' rate. For rate 16 the divisor is 1.16, so 116 becomes 100. txtIncluyeIVA and
+                ' This removes VAT from the price by dividing by 1 plus the VAT rate over 100.
+                ' For rate 16 the divisor is 1.16, so 116 becomes 100. txtIncluyeIVA and
                 ' txtTasaIVA are only set once taxes are applied, so taxes must be chosen before
                 ' lines are entered.
-                DirectCast(DatosFactura.Items(DatosFactura.Items.Count - 1).FindControl("txtPrecio"), TextBox).Text = CDbl(DirectCast(DatosFactura.Items(DatosFactura.Items.Count - 1).FindControl("txtPrecio"), TextBox).Text) / CDbl("1." + txtTasaIVA.Text)
+                DirectCast(DatosFactura.Items(DatosFactura.Items.Count - 1).FindControl("txtPrecio"), TextBox).Text = CDbl(DirectCast(DatosFactura.Items(DatosFactura.Items.Count - 1).FindControl("txtPrecio"), TextBox).Text) / (1 + CDbl(txtTasaIVA.Text) / 100)
             End If
 
             If chkDesglosarIEPS.Checked = False And chkAplicarIEPS.Checked = True Then
