@@ -37,6 +37,7 @@ Partial Class listado_facturas_empresa
         DatosFacturas.DataSource = cFacturas.CargarFacturas(EmpresaActual.NumEmpresa)
 
         DatosFacturas.DataBind()
+        cFacturas.Dispose()
         cFacturas = Nothing
 
         For iRecord = 0 To DatosFacturas.Items.Count - 1
@@ -74,7 +75,6 @@ Partial Class listado_facturas_empresa
 
         Catch ex As Exception
             lblMensaje.Text = ex.Message
-            Exit Sub
         End Try
 
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
