@@ -41,7 +41,7 @@ Public Class login
             Session("Kiosco") = IIf(Request("Kiosco") = "1", 1, 0)
 
             Dim IpLocal As String = Request.ServerVariables("REMOTE_ADDR").Trim()
-            If ((IpLocal.Substring(0, 3) <> "192") Or (IpLocal.Trim = "192.168.1.254")) Then
+            If ((Not IpLocal.StartsWith("192.168.")) Or (IpLocal.Trim = "192.168.1.254")) Then
                 ViewState("PorInternet") = True
             Else
                 ViewState("PorInternet") = False
@@ -90,25 +90,31 @@ Public Class login
 
         Session("defaultTab") = "0"
 
-        EstacionActual.BaseDatosActual = ddSistema.SelectedValue.ToString()
+        Dim BaseDatosActual As String = ddSistema.SelectedValue.ToString()
 
-        Dim Fac As New factAcceso(EstacionActual.BaseDatosActual, EstacionActual.ServidorSQL)
+        Dim Fac As New factAcceso(BaseDatosActual, EstacionActual.ServidorSQL)
         Dim oUsuario As Usuario = Nothing
 
-        oUsuario = Fac.ValidarUsuario(UUsuario, Contraseña)
+        Try
+            oUsuario = Fac.ValidarUsuario(UUsuario, Contraseña)
+        Finally
+            Fac.Dispose()
+        End Try
         Session("Usuario") = oUsuario
         Session("Estacion") = EstacionActual
 
-        Fac.Dispose()
-
         If oUsuario Is Nothing = False Then
-            Dim fest As New factEstacion(EstacionActual.BaseDatosActual, EstacionActual.ServidorSQL)
-            Dim estacion As Estacion = fest.GetEstacion()
-            estacion.BaseDatos = EstacionActual.BaseDatos
-            estacion.BaseDatosC = EstacionActual.BaseDatosC
-            estacion.BaseDatosActual = EstacionActual.BaseDatosActual
-            estacion.ServidorSQL = EstacionActual.ServidorSQL
-            fest.Dispose()
+            Dim fest As New factEstacion(BaseDatosActual, EstacionActual.ServidorSQL)
+            Dim estacion As Estacion
+            Try
+                estacion = fest.GetEstacion()
+                estacion.BaseDatos = EstacionActual.BaseDatos
+                estacion.BaseDatosC = EstacionActual.BaseDatosC
+                estacion.BaseDatosActual = BaseDatosActual
+                estacion.ServidorSQL = EstacionActual.ServidorSQL
+            Finally
+                fest.Dispose()
+            End Try
             Session("Estacion") = estacion
             FormsAuthentication.RedirectFromLoginPage("SIG", False)
         Else

@@ -10,7 +10,7 @@ Partial Public Class login
             CargaSeries()
             Session("Kiosco") = IIf(Request("Kiosco") = "1", 1, 0)
             Dim temp As String = Request.ServerVariables("REMOTE_ADDR").Trim
-            If (temp.Substring(0, 3) <> "192") Or (temp.Trim = "192.168.1.254") Then
+            If (Not temp.StartsWith("192.168.")) Or (temp.Trim = "192.168.1.254") Then
                 Me.ViewState("PorInternet") = True
             Else
                 Me.ViewState("PorInternet") = False
