@@ -15,7 +15,7 @@ Public Class nota_credito
         lblEjecutar.Text = ""
 
         If Not Page.IsPostBack Then
-            Dim objFactura As factFacturas
+            Dim objFactura As factFacturas = Nothing
             Try
                 objFactura = New factFacturas(EstacionActual.BaseDatosActual, EstacionActual.ServidorSQL)
                 ddSerieE.DataSource = objFactura.BuscarSeries()
@@ -34,9 +34,10 @@ Public Class nota_credito
                 ddSerieNCECancelar.DataSource = objFactura.BuscarSeriesNC()
                 ddSerieNCECancelar.DataBind()
 
-                objFactura.Dispose()
             Catch ex As Exception
                 lblMensaje.Text = ex.Message & "<br>ServidorSQL:" & EstacionActual.ServidorSQL & " BD1:" & EstacionActual.BaseDatos & " BD2:" & EstacionActual.BaseDatosC & " BDActual:" & EstacionActual.BaseDatosActual
+            Finally
+                If Not objFactura Is Nothing Then objFactura.Dispose()
             End Try
 
             If Request.Item("Resultado") = "0" Then
@@ -468,11 +469,13 @@ Public Class nota_credito
 
         If CDbl(lblMontoAdeudo.Text.Replace(",", "").Replace("$", "")) < MontoNotaCredito And chkAplicarEstaFactura.Checked Then
             lblMensajeNC.Text = "NO PUEDE APLICAR LA NOTA DE CREDITO A ESTA MISMA FACTURA PORQUE EL ADEUDO ES MENOR"
+            objFacturas.Dispose()
             Return
         End If
 
         If Math.Round(CDbl(lblMontoMaximo.Text.Replace(",", "").Replace("$", "")), 2) < Math.Round(MontoNotaCredito, 2) Then
             lblMensajeNC.Text = "NO PUEDE GENERAR LA NOTA DE CREDITO PORQUE SUPERARAN LAS NOTAS DE CREDITO EL TOTAL DE LA FACTURA"
+            objFacturas.Dispose()
             Return
         End If
 
@@ -526,7 +529,7 @@ Public Class nota_credito
             Response.Redirect("/facturas/nota_credito.aspx?NombreArchivoFacturaElectronica=" & NombreArchivoPDF.Trim & ".pdf&Resultado=0")
         Else
             Dim Ert As String = Right(Res.Trim, Res.Trim.Length - 2)
-            Response.Redirect("/facturas/nota_credito.aspx?Err=" & Ert.Trim & "&Resultado=1")
+            Response.Redirect("/facturas/nota_credito.aspx?Err=" & System.Web.HttpUtility.UrlEncode(Ert.Trim) & "&Resultado=1")
         End If
 
     End Sub
@@ -571,7 +574,7 @@ Public Class nota_credito
         ElseIf objFactura.TipoFactura = 2 Or objFactura.TipoFactura = 4 Then
             Session.Item("objFactura") = objFactura
             CargarCamposWEBAplicar(objFactura)
-            dgDatosFacturaAplicar.DataSource = CreateDataSource(lblPorcentaje.Text)
+            dgDatosFacturaAplicar.DataSource = CreateDataSource()
             dgDatosFacturaAplicar.DataBind()
             CargarTotalesAplicar()
         Else
@@ -616,6 +619,8 @@ Public Class nota_credito
             objFacturas.AplicarNotaCredito(lblNumNotaCredito.Text, lblNumSerieNC.Text, lblNumFactura.Text, lblNumSerie.Text, UsuarioActual.NumUsuario)
         Catch ex As Exception
             lblMensajeAplicarNotaCredito.Text = ex.Message
+        Finally
+            objFacturas.Dispose()
         End Try
     End Sub
 
@@ -682,6 +687,7 @@ Public Class nota_credito
             lblMontoPagadoFacturaAplicada.Text = FormatCurrency(objFactura.MontoPagado, 2)
             lblMontoFacturaAplicada.Text = FormatCurrency(objFactura.Monto, 2)
             objFactura = Nothing
+            objFacturas.Dispose()
             objFacturas = Nothing
             pnlAplicadaA.Visible = True
         End If
@@ -877,7 +883,7 @@ Public Class nota_credito
             Response.Redirect("/facturas/nota_credito.aspx?NombreArchivoFacturaElectronica=" & NombreArchivoPDF.Trim & ".pdf&Resultado=0")
         Else
             Dim Ert As String = Right(Res.Trim, Res.Trim.Length - 2)
-            Response.Redirect("/facturas/nota_credito.aspx?Err=" & Ert.Trim & "&Resultado=1")
+            Response.Redirect("/facturas/nota_credito.aspx?Err=" & System.Web.HttpUtility.UrlEncode(Ert.Trim) & "&Resultado=1")
         End If
     End Sub
 End Class
