@@ -22,7 +22,10 @@ Partial Public Class login
                 If UrlPrincipal = "FACTURAS" OrElse UrlPrincipal = "FACTURASDEFAULT.ASPX" Then
                     Login("0", "0")
                 ElseIf UrlPrincipal = "FACTURASAUTOFACTURA.ASPX" Then
-                    If ddSistema.SelectedValue.ToString.Trim.ToUpper = "CENTRORADEC" Then ddSistema.SelectedValue = "SELVOTO"
+                    If ddSistema.SelectedValue.ToString.Trim.ToUpper = "CENTRORADEC" Then
+                        ddSistema.SelectedValue = "SELVOTO"
+                        CargaSeries()
+                    End If
                     If EstacionActual.ConfiguracionFE.PermitirFacturacionInternet And PorInternet Then
                         Login("0", "0")
                     End If
@@ -75,29 +78,35 @@ Partial Public Class login
 
     Protected Sub Login(ByVal UUsuario As String, ByVal Contraseña As String)
         Session("defaultTab") = "0"
-        EstacionActual.BaseDatosActual = ddSistema.SelectedValue.ToString
-        Dim fBase As New factAcceso(EstacionActual.BaseDatosActual, EstacionActual.ServidorSQL)
+        Dim BaseDatosActual As String = ddSistema.SelectedValue.ToString
+        Dim fBase As New factAcceso(BaseDatosActual, EstacionActual.ServidorSQL)
         Dim Usuario As Usuario = Nothing
-        Usuario = fBase.ValidarUsuario(UUsuario, Contraseña)
-        If Usuario IsNot Nothing Then
-            Usuario.NumSerie = CInt(ddSerie.SelectedValue)
-            Usuario.SerieE = ddSerie.SelectedItem.Text
-        End If
-        Session("Usuario") = Usuario
-        Session("Estacion") = EstacionActual
-        fBase.Dispose()
+        Try
+            Usuario = fBase.ValidarUsuario(UUsuario, Contraseña)
+            If Usuario IsNot Nothing Then
+                Usuario.NumSerie = CInt(ddSerie.SelectedValue)
+                Usuario.SerieE = ddSerie.SelectedItem.Text
+            End If
+            Session("Usuario") = Usuario
+            Session("Estacion") = EstacionActual
+        Finally
+            fBase.Dispose()
+        End Try
         If Usuario IsNot Nothing Then
             'Carga variables de sesión
             Dim Estacion As Estacion
-            Dim fEstacion As New factEstacion(EstacionActual.BaseDatosActual, EstacionActual.ServidorSQL)
-            'La estacion que se obtiene es la del Centro Repostero
-            Estacion = fEstacion.GetEstacion
-            'Si pertenece a un sistema con estacion, se regresa lo que esta en global.asax (Informaicon de centro repostero y el de selvoto, sobre las bases de datos)
-            Estacion.BaseDatos = EstacionActual.BaseDatos
-            Estacion.BaseDatosC = EstacionActual.BaseDatosC
-            Estacion.BaseDatosActual = EstacionActual.BaseDatosActual
-            Estacion.ServidorSQL = EstacionActual.ServidorSQL
-            fEstacion.Dispose()
+            Dim fEstacion As New factEstacion(BaseDatosActual, EstacionActual.ServidorSQL)
+            Try
+                'La estacion que se obtiene es la del Centro Repostero
+                Estacion = fEstacion.GetEstacion
+                'Si pertenece a un sistema con estacion, se regresa lo que esta en global.asax (Informaicon de centro repostero y el de selvoto, sobre las bases de datos)
+                Estacion.BaseDatos = EstacionActual.BaseDatos
+                Estacion.BaseDatosC = EstacionActual.BaseDatosC
+                Estacion.BaseDatosActual = BaseDatosActual
+                Estacion.ServidorSQL = EstacionActual.ServidorSQL
+            Finally
+                fEstacion.Dispose()
+            End Try
             Session("Estacion") = Estacion
             FormsAuthentication.RedirectFromLoginPage("SIG", False)
         Else
