@@ -448,7 +448,7 @@ Namespace ASP
             form.ID = "form1"
             ' The background is set inline on the form, so it overrides styles from the
             ' stylesheets.
-            CType(form, IAttributeAccessor).SetAttribute("style", "width: 100%; background-image: url('/facturas/facturas/design/wm_fondo_sl.jpg'); background-repeat: no-repeat")
+            CType(form, IAttributeAccessor).SetAttribute("style", "width: 100%; background-image: url('/facturas/design/wm_fondo_sl.jpg'); background-repeat: no-repeat")
             Dim manager As Global.AjaxControlToolkit.ToolkitScriptManager
             Dim table As HtmlTable
             Dim mensaje As Label
