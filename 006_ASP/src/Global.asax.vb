@@ -206,6 +206,8 @@ Public Class global_asax
             Try
                 valor = RegKey.GetValue(NombreClave).ToString
             Catch ex As Exception
+            Finally
+                RegKey.Close()
             End Try
         End If
 
