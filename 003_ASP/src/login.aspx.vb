@@ -17,8 +17,7 @@ Public Class login
 
     Public Property EstacionActual() As Estacion
         Get
-            Dim obj As Object = CType(Application.Item("Estacion"), Estacion)
-            Return obj
+            Return CType(Application.Item("Estacion"), Estacion)
         End Get
         Set(ByVal Value As Estacion)
             ViewState("EstacionActual") = Value
@@ -26,8 +25,7 @@ Public Class login
     End Property
     Private Property PorInternet() As Boolean
         Get
-            Dim obj As Object = CType(ViewState("PorInternet"), Boolean)
-            Return obj
+            Return CType(ViewState("PorInternet"), Boolean)
         End Get
         Set(ByVal Value As Boolean)
             ViewState("PorInternet") = Value
