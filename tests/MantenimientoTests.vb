@@ -166,6 +166,11 @@ Public Class MantenimientoTests
         Assert.Contains("cfdi:Emisor", Archivo(N))
         Assert.DoesNotContain("Addenda", Archivo(N))
         Assert.True(File.Exists(Path.Combine(Sitio.Carpeta, "fe", "xml", Carpeta, "SPA010101AB1_SM73_00000003_XAXX010101000SinAddenda.xml")))
+
+        ' Un rango en la dirección sin serie abre la página.
+        N.Abrir("mantenimiento_facturas/listar_facturas.aspx?FacturaInicial=1&FacturaFinal=3&NumEmpresa=" & NumEmpresa)
+        Assert.Equal(200, N.Estado)
+        Assert.Contains("MANTTRES COMBUSTIBLES", N.Html)
     End Sub
 
     <Fact>
@@ -197,6 +202,11 @@ Public Class MantenimientoTests
         N.Enviar(Ninguno, "ibXMLSinAddenda")
         Assert.Contains("SPA010101AB1_SM75_00000001_XAXX010101000SinAddenda.xml", N.ContentDisposition)
         Assert.DoesNotContain("Addenda", Archivo(N))
+
+        ' Un rango en la dirección sin serie abre la página.
+        N.Abrir("mantenimiento_facturas/listar_solo_facturas.aspx?FacturaInicial=1&FacturaFinal=1")
+        Assert.Equal(200, N.Estado)
+        Assert.Contains("GvFacturas", N.Html)
     End Sub
 
     ''' <summary>Un nombre de archivo que sale de los directorios de facturas no se envía.</summary>

@@ -29,7 +29,7 @@ Partial Class listar_facturas
             ' list.
             Me.txtFacturaInicial.Text = Session("FacturaInicial")
             Me.txtFacturaFinal.Text = Session("FacturaFinal")
-            ddlNumSerie.SelectedValue = (ToEntero(Session("NumSerie").ToString))
+            ddlNumSerie.SelectedValue = (ToEntero(Session("NumSerie")))
             If Me.Request("NumEmpresa") IsNot Nothing AndAlso ToEntero(Me.Request("NumEmpresa").ToString) > 0 Then
                 ' Kept in ViewState so that search, paging and downloads keep the company without
                 ' the query string.

@@ -15,7 +15,7 @@ Partial Class mantenimiento_facturas_listar_solo_facturas
 
             txtFacturaInicial.Text = Session("FacturaInicial")
             txtFacturaFinal.Text = Session("FacturaFinal")
-            ddlNumSerie.SelectedValue = ToEntero(Session("NumSerie").ToString)
+            ddlNumSerie.SelectedValue = ToEntero(Session("NumSerie"))
 
             CargaFacturas()
         End If
